@@ -1,0 +1,3 @@
+Public Class modern_40_80
+
+End Class

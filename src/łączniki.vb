@@ -1,0 +1,3 @@
+Public Class łączniki
+
+End Class
