@@ -3,12 +3,12 @@
 ''' </summary>
 Public Class Quadro_proste
 
-    Protected Overrides Sub otwórz_uchwyt()
+    Protected Overrides Function okno_uchwytu() As Form
         If ComboBox1.SelectedIndex = 0 Then
-            uchwyt_quadro_poj.Show()
+            Return uchwyt_quadro_poj
         Else
-            uchwyt_quadro_pod.Show()
+            Return uchwyt_quadro_pod
         End If
-    End Sub
+    End Function
 
 End Class

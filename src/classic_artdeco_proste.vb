@@ -4,17 +4,17 @@
 ''' </summary>
 Public Class classic_artdeco_proste
 
-    Protected Overrides Sub otwórz_uchwyt()
+    Protected Overrides Function okno_uchwytu() As Form
         Select Case karnisz.uchwyt_rodzaj
             Case 1
-                uchwyt_poj_rura.Show()
+                Return uchwyt_poj_rura
             Case 2
-                uchwyt_poj_szyna.Show()
+                Return uchwyt_poj_szyna
             Case 4
-                uchwyt_pod_rura_szyna.Show()
+                Return uchwyt_pod_rura_szyna
             Case 5
-                uchwyt_pod_szyna_szyna.Show()
+                Return uchwyt_pod_szyna_szyna
         End Select
-    End Sub
+    End Function
 
 End Class

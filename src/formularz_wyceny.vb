@@ -12,10 +12,11 @@ Public Class formularz_wyceny
     Protected gięcie As Byte
 
     ''' <summary>
-    ''' Okno uchwytu dla karnisz.uchwyt_rodzaj; formularz pochodny wybiera je i otwiera.
+    ''' Okno uchwytu dla karnisz.uchwyt_rodzaj; wybiera je formularz pochodny.
     ''' </summary>
-    Protected Overridable Sub otwórz_uchwyt()
-    End Sub
+    Protected Overridable Function okno_uchwytu() As Form
+        Return Nothing
+    End Function
 
     ''' <summary>
     ''' Gdy czegoś nie wybrano, mówi co i zwraca False. Inaczej zapisuje wybór w karnisz.
@@ -45,7 +46,10 @@ Public Class formularz_wyceny
     End Function
 
     Private Sub uchwyt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        If wybór_zapisany() Then otwórz_uchwyt()
+        If Not wybór_zapisany() Then Exit Sub
+        Dim okno As Form = okno_uchwytu()
+        AddHandler okno.FormClosed, AddressOf uchwyt_zamknięty
+        okno.Show()
     End Sub
 
     ''' <summary>
@@ -75,13 +79,11 @@ Public Class formularz_wyceny
     End Sub
 
     ''' <summary>
-    ''' Po zamknięciu okna uchwytu ten formularz znów jest aktywny i pokazuje zapisany uchwyt.
+    ''' Po zamknięciu okna uchwytu pokazuje uchwyt, który ono zapisało w karnisz.
     ''' </summary>
-    Private Sub formularz_wyceny_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Activated
-        If karnisz.moduł = Name Then
-            uchwyt_opis_txt.Text = karnisz.uchwyt_opis
-            uchwyt_dł_txt.Text = karnisz.uchwyt_dł
-        End If
+    Private Sub uchwyt_zamknięty(ByVal sender As System.Object, ByVal e As FormClosedEventArgs)
+        uchwyt_opis_txt.Text = karnisz.uchwyt_opis
+        uchwyt_dł_txt.Text = karnisz.uchwyt_dł
     End Sub
 
     ''' <summary>

@@ -3,19 +3,19 @@
 ''' </summary>
 Public Class techno_proste
 
-    Protected Overrides Sub otwórz_uchwyt()
+    Protected Overrides Function okno_uchwytu() As Form
         Select Case karnisz.uchwyt_rodzaj
             Case 1
-                uchwyt_poj_rura_techno.Show()
+                Return uchwyt_poj_rura_techno
             Case 2
-                uchwyt_poj_szyna.Show()
+                Return uchwyt_poj_szyna
             Case 3
-                uchwyt_pod_rura_techno.Show()
+                Return uchwyt_pod_rura_techno
             Case 4
-                uchwyt_pod_rura_szyna_techno.Show()
+                Return uchwyt_pod_rura_szyna_techno
             Case 5
-                uchwyt_pod_szyna_szyna.Show()
+                Return uchwyt_pod_szyna_szyna
         End Select
-    End Sub
+    End Function
 
 End Class
