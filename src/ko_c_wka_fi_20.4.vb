@@ -529,4 +529,659 @@ Partial Public Class końcówka_fi_20_20
 
     End Sub
 
+    ''' <summary>
+    ''' Second rod, k2_17 to k2_32: the caps, prices and refusals of k17 to k32, except that the
+    ''' tube-only refusal follows this rod as in k2_1 and k2_14 (uchwyt_rodzaj 4 or 5).
+    ''' </summary>
+    Private Sub k2_17_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles k2_17.Click
+        If karnisz.uchwyt_rodzaj = 4 Or karnisz.uchwyt_rodzaj = 5 Then
+            MsgBox("dostępne na rurę", MsgBoxStyle.Information)
+            Exit Sub
+        ElseIf karnisz.moduł = "techno_proste" Then
+            MsgBox("dostępne w kolekcji CLASSIC ; ART-DECO" & vbLf & "kolor antico ; satyna", MsgBoxStyle.Information)
+            Exit Sub
+        ElseIf karnisz.kolor = "poler" Then
+            MsgBox("dostępne kolor antico ; satyna", MsgBoxStyle.Information)
+            Exit Sub
+        End If
+        k2_1.BorderStyle = BorderStyle.None
+        k2_2.BorderStyle = BorderStyle.None
+        k2_3.BorderStyle = BorderStyle.None
+        k2_4.BorderStyle = BorderStyle.None
+        k2_5.BorderStyle = BorderStyle.None
+        k2_6.BorderStyle = BorderStyle.None
+        k2_7.BorderStyle = BorderStyle.None
+        k2_8.BorderStyle = BorderStyle.None
+        k2_9.BorderStyle = BorderStyle.None
+        k2_10.BorderStyle = BorderStyle.None
+        k2_11.BorderStyle = BorderStyle.None
+        k2_12.BorderStyle = BorderStyle.None
+        k2_13.BorderStyle = BorderStyle.None
+        k2_14.BorderStyle = BorderStyle.None
+        k2_15.BorderStyle = BorderStyle.None
+        k2_16.BorderStyle = BorderStyle.None
+        k2_17.BorderStyle = BorderStyle.None
+        k2_18.BorderStyle = BorderStyle.None
+        k2_19.BorderStyle = BorderStyle.None
+        k2_20.BorderStyle = BorderStyle.None
+        k2_21.BorderStyle = BorderStyle.None
+        k2_22.BorderStyle = BorderStyle.None
+        k2_23.BorderStyle = BorderStyle.None
+        k2_24.BorderStyle = BorderStyle.None
+        k2_25.BorderStyle = BorderStyle.None
+        k2_26.BorderStyle = BorderStyle.None
+        k2_27.BorderStyle = BorderStyle.None
+        k2_28.BorderStyle = BorderStyle.None
+        k2_29.BorderStyle = BorderStyle.None
+        k2_30.BorderStyle = BorderStyle.None
+        k2_31.BorderStyle = BorderStyle.None
+        k2_32.BorderStyle = BorderStyle.None
+        k2_33.BorderStyle = BorderStyle.None
+        k2_17.BorderStyle = BorderStyle.Fixed3D
+        karnisz.końcówka_2 = "art-deco"
+        karnisz.końcówka_2_cena = 15
+    End Sub
+
+    Private Sub k2_18_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles k2_18.Click
+        k2_1.BorderStyle = BorderStyle.None
+        k2_2.BorderStyle = BorderStyle.None
+        k2_3.BorderStyle = BorderStyle.None
+        k2_4.BorderStyle = BorderStyle.None
+        k2_5.BorderStyle = BorderStyle.None
+        k2_6.BorderStyle = BorderStyle.None
+        k2_7.BorderStyle = BorderStyle.None
+        k2_8.BorderStyle = BorderStyle.None
+        k2_9.BorderStyle = BorderStyle.None
+        k2_10.BorderStyle = BorderStyle.None
+        k2_11.BorderStyle = BorderStyle.None
+        k2_12.BorderStyle = BorderStyle.None
+        k2_13.BorderStyle = BorderStyle.None
+        k2_14.BorderStyle = BorderStyle.None
+        k2_15.BorderStyle = BorderStyle.None
+        k2_16.BorderStyle = BorderStyle.None
+        k2_17.BorderStyle = BorderStyle.None
+        k2_18.BorderStyle = BorderStyle.None
+        k2_19.BorderStyle = BorderStyle.None
+        k2_20.BorderStyle = BorderStyle.None
+        k2_21.BorderStyle = BorderStyle.None
+        k2_22.BorderStyle = BorderStyle.None
+        k2_23.BorderStyle = BorderStyle.None
+        k2_24.BorderStyle = BorderStyle.None
+        k2_25.BorderStyle = BorderStyle.None
+        k2_26.BorderStyle = BorderStyle.None
+        k2_27.BorderStyle = BorderStyle.None
+        k2_28.BorderStyle = BorderStyle.None
+        k2_29.BorderStyle = BorderStyle.None
+        k2_30.BorderStyle = BorderStyle.None
+        k2_31.BorderStyle = BorderStyle.None
+        k2_32.BorderStyle = BorderStyle.None
+        k2_33.BorderStyle = BorderStyle.None
+        k2_18.BorderStyle = BorderStyle.Fixed3D
+        karnisz.końcówka_2 = "ceramika melon ecru"
+        karnisz.końcówka_2_cena = 50
+    End Sub
+
+    Private Sub k2_19_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles k2_19.Click
+        k2_1.BorderStyle = BorderStyle.None
+        k2_2.BorderStyle = BorderStyle.None
+        k2_3.BorderStyle = BorderStyle.None
+        k2_4.BorderStyle = BorderStyle.None
+        k2_5.BorderStyle = BorderStyle.None
+        k2_6.BorderStyle = BorderStyle.None
+        k2_7.BorderStyle = BorderStyle.None
+        k2_8.BorderStyle = BorderStyle.None
+        k2_9.BorderStyle = BorderStyle.None
+        k2_10.BorderStyle = BorderStyle.None
+        k2_11.BorderStyle = BorderStyle.None
+        k2_12.BorderStyle = BorderStyle.None
+        k2_13.BorderStyle = BorderStyle.None
+        k2_14.BorderStyle = BorderStyle.None
+        k2_15.BorderStyle = BorderStyle.None
+        k2_16.BorderStyle = BorderStyle.None
+        k2_17.BorderStyle = BorderStyle.None
+        k2_18.BorderStyle = BorderStyle.None
+        k2_19.BorderStyle = BorderStyle.None
+        k2_20.BorderStyle = BorderStyle.None
+        k2_21.BorderStyle = BorderStyle.None
+        k2_22.BorderStyle = BorderStyle.None
+        k2_23.BorderStyle = BorderStyle.None
+        k2_24.BorderStyle = BorderStyle.None
+        k2_25.BorderStyle = BorderStyle.None
+        k2_26.BorderStyle = BorderStyle.None
+        k2_27.BorderStyle = BorderStyle.None
+        k2_28.BorderStyle = BorderStyle.None
+        k2_29.BorderStyle = BorderStyle.None
+        k2_30.BorderStyle = BorderStyle.None
+        k2_31.BorderStyle = BorderStyle.None
+        k2_32.BorderStyle = BorderStyle.None
+        k2_33.BorderStyle = BorderStyle.None
+        k2_19.BorderStyle = BorderStyle.Fixed3D
+        karnisz.końcówka_2 = "ceramika melon brąz"
+        karnisz.końcówka_2_cena = 50
+    End Sub
+
+    Private Sub k2_20_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles k2_20.Click
+        k2_1.BorderStyle = BorderStyle.None
+        k2_2.BorderStyle = BorderStyle.None
+        k2_3.BorderStyle = BorderStyle.None
+        k2_4.BorderStyle = BorderStyle.None
+        k2_5.BorderStyle = BorderStyle.None
+        k2_6.BorderStyle = BorderStyle.None
+        k2_7.BorderStyle = BorderStyle.None
+        k2_8.BorderStyle = BorderStyle.None
+        k2_9.BorderStyle = BorderStyle.None
+        k2_10.BorderStyle = BorderStyle.None
+        k2_11.BorderStyle = BorderStyle.None
+        k2_12.BorderStyle = BorderStyle.None
+        k2_13.BorderStyle = BorderStyle.None
+        k2_14.BorderStyle = BorderStyle.None
+        k2_15.BorderStyle = BorderStyle.None
+        k2_16.BorderStyle = BorderStyle.None
+        k2_17.BorderStyle = BorderStyle.None
+        k2_18.BorderStyle = BorderStyle.None
+        k2_19.BorderStyle = BorderStyle.None
+        k2_20.BorderStyle = BorderStyle.None
+        k2_21.BorderStyle = BorderStyle.None
+        k2_22.BorderStyle = BorderStyle.None
+        k2_23.BorderStyle = BorderStyle.None
+        k2_24.BorderStyle = BorderStyle.None
+        k2_25.BorderStyle = BorderStyle.None
+        k2_26.BorderStyle = BorderStyle.None
+        k2_27.BorderStyle = BorderStyle.None
+        k2_28.BorderStyle = BorderStyle.None
+        k2_29.BorderStyle = BorderStyle.None
+        k2_30.BorderStyle = BorderStyle.None
+        k2_31.BorderStyle = BorderStyle.None
+        k2_32.BorderStyle = BorderStyle.None
+        k2_33.BorderStyle = BorderStyle.None
+        k2_20.BorderStyle = BorderStyle.Fixed3D
+        karnisz.końcówka_2 = "ceramika melon czerwień"
+        karnisz.końcówka_2_cena = 50
+    End Sub
+
+    Private Sub k2_21_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles k2_21.Click
+        k2_1.BorderStyle = BorderStyle.None
+        k2_2.BorderStyle = BorderStyle.None
+        k2_3.BorderStyle = BorderStyle.None
+        k2_4.BorderStyle = BorderStyle.None
+        k2_5.BorderStyle = BorderStyle.None
+        k2_6.BorderStyle = BorderStyle.None
+        k2_7.BorderStyle = BorderStyle.None
+        k2_8.BorderStyle = BorderStyle.None
+        k2_9.BorderStyle = BorderStyle.None
+        k2_10.BorderStyle = BorderStyle.None
+        k2_11.BorderStyle = BorderStyle.None
+        k2_12.BorderStyle = BorderStyle.None
+        k2_13.BorderStyle = BorderStyle.None
+        k2_14.BorderStyle = BorderStyle.None
+        k2_15.BorderStyle = BorderStyle.None
+        k2_16.BorderStyle = BorderStyle.None
+        k2_17.BorderStyle = BorderStyle.None
+        k2_18.BorderStyle = BorderStyle.None
+        k2_19.BorderStyle = BorderStyle.None
+        k2_20.BorderStyle = BorderStyle.None
+        k2_21.BorderStyle = BorderStyle.None
+        k2_22.BorderStyle = BorderStyle.None
+        k2_23.BorderStyle = BorderStyle.None
+        k2_24.BorderStyle = BorderStyle.None
+        k2_25.BorderStyle = BorderStyle.None
+        k2_26.BorderStyle = BorderStyle.None
+        k2_27.BorderStyle = BorderStyle.None
+        k2_28.BorderStyle = BorderStyle.None
+        k2_29.BorderStyle = BorderStyle.None
+        k2_30.BorderStyle = BorderStyle.None
+        k2_31.BorderStyle = BorderStyle.None
+        k2_32.BorderStyle = BorderStyle.None
+        k2_33.BorderStyle = BorderStyle.None
+        k2_21.BorderStyle = BorderStyle.Fixed3D
+        karnisz.końcówka_2 = "kula szkło mrożone"
+        karnisz.końcówka_2_cena = 50
+    End Sub
+
+    Private Sub k2_22_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles k2_22.Click
+        k2_1.BorderStyle = BorderStyle.None
+        k2_2.BorderStyle = BorderStyle.None
+        k2_3.BorderStyle = BorderStyle.None
+        k2_4.BorderStyle = BorderStyle.None
+        k2_5.BorderStyle = BorderStyle.None
+        k2_6.BorderStyle = BorderStyle.None
+        k2_7.BorderStyle = BorderStyle.None
+        k2_8.BorderStyle = BorderStyle.None
+        k2_9.BorderStyle = BorderStyle.None
+        k2_10.BorderStyle = BorderStyle.None
+        k2_11.BorderStyle = BorderStyle.None
+        k2_12.BorderStyle = BorderStyle.None
+        k2_13.BorderStyle = BorderStyle.None
+        k2_14.BorderStyle = BorderStyle.None
+        k2_15.BorderStyle = BorderStyle.None
+        k2_16.BorderStyle = BorderStyle.None
+        k2_17.BorderStyle = BorderStyle.None
+        k2_18.BorderStyle = BorderStyle.None
+        k2_19.BorderStyle = BorderStyle.None
+        k2_20.BorderStyle = BorderStyle.None
+        k2_21.BorderStyle = BorderStyle.None
+        k2_22.BorderStyle = BorderStyle.None
+        k2_23.BorderStyle = BorderStyle.None
+        k2_24.BorderStyle = BorderStyle.None
+        k2_25.BorderStyle = BorderStyle.None
+        k2_26.BorderStyle = BorderStyle.None
+        k2_27.BorderStyle = BorderStyle.None
+        k2_28.BorderStyle = BorderStyle.None
+        k2_29.BorderStyle = BorderStyle.None
+        k2_30.BorderStyle = BorderStyle.None
+        k2_31.BorderStyle = BorderStyle.None
+        k2_32.BorderStyle = BorderStyle.None
+        k2_33.BorderStyle = BorderStyle.None
+        k2_22.BorderStyle = BorderStyle.Fixed3D
+        karnisz.końcówka_2 = "ceramika ul ecru"
+        karnisz.końcówka_2_cena = 50
+    End Sub
+
+    Private Sub k2_23_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles k2_23.Click
+        k2_1.BorderStyle = BorderStyle.None
+        k2_2.BorderStyle = BorderStyle.None
+        k2_3.BorderStyle = BorderStyle.None
+        k2_4.BorderStyle = BorderStyle.None
+        k2_5.BorderStyle = BorderStyle.None
+        k2_6.BorderStyle = BorderStyle.None
+        k2_7.BorderStyle = BorderStyle.None
+        k2_8.BorderStyle = BorderStyle.None
+        k2_9.BorderStyle = BorderStyle.None
+        k2_10.BorderStyle = BorderStyle.None
+        k2_11.BorderStyle = BorderStyle.None
+        k2_12.BorderStyle = BorderStyle.None
+        k2_13.BorderStyle = BorderStyle.None
+        k2_14.BorderStyle = BorderStyle.None
+        k2_15.BorderStyle = BorderStyle.None
+        k2_16.BorderStyle = BorderStyle.None
+        k2_17.BorderStyle = BorderStyle.None
+        k2_18.BorderStyle = BorderStyle.None
+        k2_19.BorderStyle = BorderStyle.None
+        k2_20.BorderStyle = BorderStyle.None
+        k2_21.BorderStyle = BorderStyle.None
+        k2_22.BorderStyle = BorderStyle.None
+        k2_23.BorderStyle = BorderStyle.None
+        k2_24.BorderStyle = BorderStyle.None
+        k2_25.BorderStyle = BorderStyle.None
+        k2_26.BorderStyle = BorderStyle.None
+        k2_27.BorderStyle = BorderStyle.None
+        k2_28.BorderStyle = BorderStyle.None
+        k2_29.BorderStyle = BorderStyle.None
+        k2_30.BorderStyle = BorderStyle.None
+        k2_31.BorderStyle = BorderStyle.None
+        k2_32.BorderStyle = BorderStyle.None
+        k2_33.BorderStyle = BorderStyle.None
+        k2_23.BorderStyle = BorderStyle.Fixed3D
+        karnisz.końcówka_2 = "ceramika ul brąz"
+        karnisz.końcówka_2_cena = 50
+    End Sub
+
+    Private Sub k2_24_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles k2_24.Click
+        k2_1.BorderStyle = BorderStyle.None
+        k2_2.BorderStyle = BorderStyle.None
+        k2_3.BorderStyle = BorderStyle.None
+        k2_4.BorderStyle = BorderStyle.None
+        k2_5.BorderStyle = BorderStyle.None
+        k2_6.BorderStyle = BorderStyle.None
+        k2_7.BorderStyle = BorderStyle.None
+        k2_8.BorderStyle = BorderStyle.None
+        k2_9.BorderStyle = BorderStyle.None
+        k2_10.BorderStyle = BorderStyle.None
+        k2_11.BorderStyle = BorderStyle.None
+        k2_12.BorderStyle = BorderStyle.None
+        k2_13.BorderStyle = BorderStyle.None
+        k2_14.BorderStyle = BorderStyle.None
+        k2_15.BorderStyle = BorderStyle.None
+        k2_16.BorderStyle = BorderStyle.None
+        k2_17.BorderStyle = BorderStyle.None
+        k2_18.BorderStyle = BorderStyle.None
+        k2_19.BorderStyle = BorderStyle.None
+        k2_20.BorderStyle = BorderStyle.None
+        k2_21.BorderStyle = BorderStyle.None
+        k2_22.BorderStyle = BorderStyle.None
+        k2_23.BorderStyle = BorderStyle.None
+        k2_24.BorderStyle = BorderStyle.None
+        k2_25.BorderStyle = BorderStyle.None
+        k2_26.BorderStyle = BorderStyle.None
+        k2_27.BorderStyle = BorderStyle.None
+        k2_28.BorderStyle = BorderStyle.None
+        k2_29.BorderStyle = BorderStyle.None
+        k2_30.BorderStyle = BorderStyle.None
+        k2_31.BorderStyle = BorderStyle.None
+        k2_32.BorderStyle = BorderStyle.None
+        k2_33.BorderStyle = BorderStyle.None
+        k2_24.BorderStyle = BorderStyle.Fixed3D
+        karnisz.końcówka_2 = "ul szkło zielone"
+        karnisz.końcówka_2_cena = 50
+    End Sub
+
+    Private Sub k2_25_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles k2_25.Click
+        k2_1.BorderStyle = BorderStyle.None
+        k2_2.BorderStyle = BorderStyle.None
+        k2_3.BorderStyle = BorderStyle.None
+        k2_4.BorderStyle = BorderStyle.None
+        k2_5.BorderStyle = BorderStyle.None
+        k2_6.BorderStyle = BorderStyle.None
+        k2_7.BorderStyle = BorderStyle.None
+        k2_8.BorderStyle = BorderStyle.None
+        k2_9.BorderStyle = BorderStyle.None
+        k2_10.BorderStyle = BorderStyle.None
+        k2_11.BorderStyle = BorderStyle.None
+        k2_12.BorderStyle = BorderStyle.None
+        k2_13.BorderStyle = BorderStyle.None
+        k2_14.BorderStyle = BorderStyle.None
+        k2_15.BorderStyle = BorderStyle.None
+        k2_16.BorderStyle = BorderStyle.None
+        k2_17.BorderStyle = BorderStyle.None
+        k2_18.BorderStyle = BorderStyle.None
+        k2_19.BorderStyle = BorderStyle.None
+        k2_20.BorderStyle = BorderStyle.None
+        k2_21.BorderStyle = BorderStyle.None
+        k2_22.BorderStyle = BorderStyle.None
+        k2_23.BorderStyle = BorderStyle.None
+        k2_24.BorderStyle = BorderStyle.None
+        k2_25.BorderStyle = BorderStyle.None
+        k2_26.BorderStyle = BorderStyle.None
+        k2_27.BorderStyle = BorderStyle.None
+        k2_28.BorderStyle = BorderStyle.None
+        k2_29.BorderStyle = BorderStyle.None
+        k2_30.BorderStyle = BorderStyle.None
+        k2_31.BorderStyle = BorderStyle.None
+        k2_32.BorderStyle = BorderStyle.None
+        k2_33.BorderStyle = BorderStyle.None
+        k2_25.BorderStyle = BorderStyle.Fixed3D
+        karnisz.końcówka_2 = "kula szkło pomarańczowe"
+        karnisz.końcówka_2_cena = 50
+    End Sub
+
+    Private Sub k2_26_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles k2_26.Click
+        k2_1.BorderStyle = BorderStyle.None
+        k2_2.BorderStyle = BorderStyle.None
+        k2_3.BorderStyle = BorderStyle.None
+        k2_4.BorderStyle = BorderStyle.None
+        k2_5.BorderStyle = BorderStyle.None
+        k2_6.BorderStyle = BorderStyle.None
+        k2_7.BorderStyle = BorderStyle.None
+        k2_8.BorderStyle = BorderStyle.None
+        k2_9.BorderStyle = BorderStyle.None
+        k2_10.BorderStyle = BorderStyle.None
+        k2_11.BorderStyle = BorderStyle.None
+        k2_12.BorderStyle = BorderStyle.None
+        k2_13.BorderStyle = BorderStyle.None
+        k2_14.BorderStyle = BorderStyle.None
+        k2_15.BorderStyle = BorderStyle.None
+        k2_16.BorderStyle = BorderStyle.None
+        k2_17.BorderStyle = BorderStyle.None
+        k2_18.BorderStyle = BorderStyle.None
+        k2_19.BorderStyle = BorderStyle.None
+        k2_20.BorderStyle = BorderStyle.None
+        k2_21.BorderStyle = BorderStyle.None
+        k2_22.BorderStyle = BorderStyle.None
+        k2_23.BorderStyle = BorderStyle.None
+        k2_24.BorderStyle = BorderStyle.None
+        k2_25.BorderStyle = BorderStyle.None
+        k2_26.BorderStyle = BorderStyle.None
+        k2_27.BorderStyle = BorderStyle.None
+        k2_28.BorderStyle = BorderStyle.None
+        k2_29.BorderStyle = BorderStyle.None
+        k2_30.BorderStyle = BorderStyle.None
+        k2_31.BorderStyle = BorderStyle.None
+        k2_32.BorderStyle = BorderStyle.None
+        k2_33.BorderStyle = BorderStyle.None
+        k2_26.BorderStyle = BorderStyle.Fixed3D
+        karnisz.końcówka_2 = "ul szkło pomarańczowe"
+        karnisz.końcówka_2_cena = 50
+    End Sub
+
+    Private Sub k2_27_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles k2_27.Click
+        If karnisz.kolor = "poler" Then
+            MsgBox("dostępne kolor inox ; antico ; satyna", MsgBoxStyle.Information)
+            Exit Sub
+        End If
+        k2_1.BorderStyle = BorderStyle.None
+        k2_2.BorderStyle = BorderStyle.None
+        k2_3.BorderStyle = BorderStyle.None
+        k2_4.BorderStyle = BorderStyle.None
+        k2_5.BorderStyle = BorderStyle.None
+        k2_6.BorderStyle = BorderStyle.None
+        k2_7.BorderStyle = BorderStyle.None
+        k2_8.BorderStyle = BorderStyle.None
+        k2_9.BorderStyle = BorderStyle.None
+        k2_10.BorderStyle = BorderStyle.None
+        k2_11.BorderStyle = BorderStyle.None
+        k2_12.BorderStyle = BorderStyle.None
+        k2_13.BorderStyle = BorderStyle.None
+        k2_14.BorderStyle = BorderStyle.None
+        k2_15.BorderStyle = BorderStyle.None
+        k2_16.BorderStyle = BorderStyle.None
+        k2_17.BorderStyle = BorderStyle.None
+        k2_18.BorderStyle = BorderStyle.None
+        k2_19.BorderStyle = BorderStyle.None
+        k2_20.BorderStyle = BorderStyle.None
+        k2_21.BorderStyle = BorderStyle.None
+        k2_22.BorderStyle = BorderStyle.None
+        k2_23.BorderStyle = BorderStyle.None
+        k2_24.BorderStyle = BorderStyle.None
+        k2_25.BorderStyle = BorderStyle.None
+        k2_26.BorderStyle = BorderStyle.None
+        k2_27.BorderStyle = BorderStyle.None
+        k2_28.BorderStyle = BorderStyle.None
+        k2_29.BorderStyle = BorderStyle.None
+        k2_30.BorderStyle = BorderStyle.None
+        k2_31.BorderStyle = BorderStyle.None
+        k2_32.BorderStyle = BorderStyle.None
+        k2_33.BorderStyle = BorderStyle.None
+        k2_27.BorderStyle = BorderStyle.Fixed3D
+        karnisz.końcówka_2 = "walec SWAROVSKI"
+        karnisz.końcówka_2_cena = 75
+    End Sub
+
+    Private Sub k2_28_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles k2_28.Click
+        If karnisz.kolor = "poler" Then
+            MsgBox("dostępne kolor inox ; antico ; satyna", MsgBoxStyle.Information)
+            Exit Sub
+        End If
+        k2_1.BorderStyle = BorderStyle.None
+        k2_2.BorderStyle = BorderStyle.None
+        k2_3.BorderStyle = BorderStyle.None
+        k2_4.BorderStyle = BorderStyle.None
+        k2_5.BorderStyle = BorderStyle.None
+        k2_6.BorderStyle = BorderStyle.None
+        k2_7.BorderStyle = BorderStyle.None
+        k2_8.BorderStyle = BorderStyle.None
+        k2_9.BorderStyle = BorderStyle.None
+        k2_10.BorderStyle = BorderStyle.None
+        k2_11.BorderStyle = BorderStyle.None
+        k2_12.BorderStyle = BorderStyle.None
+        k2_13.BorderStyle = BorderStyle.None
+        k2_14.BorderStyle = BorderStyle.None
+        k2_15.BorderStyle = BorderStyle.None
+        k2_16.BorderStyle = BorderStyle.None
+        k2_17.BorderStyle = BorderStyle.None
+        k2_18.BorderStyle = BorderStyle.None
+        k2_19.BorderStyle = BorderStyle.None
+        k2_20.BorderStyle = BorderStyle.None
+        k2_21.BorderStyle = BorderStyle.None
+        k2_22.BorderStyle = BorderStyle.None
+        k2_23.BorderStyle = BorderStyle.None
+        k2_24.BorderStyle = BorderStyle.None
+        k2_25.BorderStyle = BorderStyle.None
+        k2_26.BorderStyle = BorderStyle.None
+        k2_27.BorderStyle = BorderStyle.None
+        k2_28.BorderStyle = BorderStyle.None
+        k2_29.BorderStyle = BorderStyle.None
+        k2_30.BorderStyle = BorderStyle.None
+        k2_31.BorderStyle = BorderStyle.None
+        k2_32.BorderStyle = BorderStyle.None
+        k2_33.BorderStyle = BorderStyle.None
+        k2_28.BorderStyle = BorderStyle.Fixed3D
+        karnisz.końcówka_2 = "prostokąt SWAROVSKI"
+        karnisz.końcówka_2_cena = 140
+    End Sub
+
+    Private Sub k2_29_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles k2_29.Click
+        If karnisz.kolor = "poler" Then
+            MsgBox("dostępne kolor inox ; antico ; satyna", MsgBoxStyle.Information)
+            Exit Sub
+        End If
+        k2_1.BorderStyle = BorderStyle.None
+        k2_2.BorderStyle = BorderStyle.None
+        k2_3.BorderStyle = BorderStyle.None
+        k2_4.BorderStyle = BorderStyle.None
+        k2_5.BorderStyle = BorderStyle.None
+        k2_6.BorderStyle = BorderStyle.None
+        k2_7.BorderStyle = BorderStyle.None
+        k2_8.BorderStyle = BorderStyle.None
+        k2_9.BorderStyle = BorderStyle.None
+        k2_10.BorderStyle = BorderStyle.None
+        k2_11.BorderStyle = BorderStyle.None
+        k2_12.BorderStyle = BorderStyle.None
+        k2_13.BorderStyle = BorderStyle.None
+        k2_14.BorderStyle = BorderStyle.None
+        k2_15.BorderStyle = BorderStyle.None
+        k2_16.BorderStyle = BorderStyle.None
+        k2_17.BorderStyle = BorderStyle.None
+        k2_18.BorderStyle = BorderStyle.None
+        k2_19.BorderStyle = BorderStyle.None
+        k2_20.BorderStyle = BorderStyle.None
+        k2_21.BorderStyle = BorderStyle.None
+        k2_22.BorderStyle = BorderStyle.None
+        k2_23.BorderStyle = BorderStyle.None
+        k2_24.BorderStyle = BorderStyle.None
+        k2_25.BorderStyle = BorderStyle.None
+        k2_26.BorderStyle = BorderStyle.None
+        k2_27.BorderStyle = BorderStyle.None
+        k2_28.BorderStyle = BorderStyle.None
+        k2_29.BorderStyle = BorderStyle.None
+        k2_30.BorderStyle = BorderStyle.None
+        k2_31.BorderStyle = BorderStyle.None
+        k2_32.BorderStyle = BorderStyle.None
+        k2_33.BorderStyle = BorderStyle.None
+        k2_29.BorderStyle = BorderStyle.Fixed3D
+        karnisz.końcówka_2 = "trapez SWAROVSKI"
+        karnisz.końcówka_2_cena = 140
+    End Sub
+
+    Private Sub k2_30_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles k2_30.Click
+        If karnisz.kolor = "poler" Then
+            MsgBox("dostępne kolor inox ; antico ; satyna", MsgBoxStyle.Information)
+            Exit Sub
+        End If
+        k2_1.BorderStyle = BorderStyle.None
+        k2_2.BorderStyle = BorderStyle.None
+        k2_3.BorderStyle = BorderStyle.None
+        k2_4.BorderStyle = BorderStyle.None
+        k2_5.BorderStyle = BorderStyle.None
+        k2_6.BorderStyle = BorderStyle.None
+        k2_7.BorderStyle = BorderStyle.None
+        k2_8.BorderStyle = BorderStyle.None
+        k2_9.BorderStyle = BorderStyle.None
+        k2_10.BorderStyle = BorderStyle.None
+        k2_11.BorderStyle = BorderStyle.None
+        k2_12.BorderStyle = BorderStyle.None
+        k2_13.BorderStyle = BorderStyle.None
+        k2_14.BorderStyle = BorderStyle.None
+        k2_15.BorderStyle = BorderStyle.None
+        k2_16.BorderStyle = BorderStyle.None
+        k2_17.BorderStyle = BorderStyle.None
+        k2_18.BorderStyle = BorderStyle.None
+        k2_19.BorderStyle = BorderStyle.None
+        k2_20.BorderStyle = BorderStyle.None
+        k2_21.BorderStyle = BorderStyle.None
+        k2_22.BorderStyle = BorderStyle.None
+        k2_23.BorderStyle = BorderStyle.None
+        k2_24.BorderStyle = BorderStyle.None
+        k2_25.BorderStyle = BorderStyle.None
+        k2_26.BorderStyle = BorderStyle.None
+        k2_27.BorderStyle = BorderStyle.None
+        k2_28.BorderStyle = BorderStyle.None
+        k2_29.BorderStyle = BorderStyle.None
+        k2_30.BorderStyle = BorderStyle.None
+        k2_31.BorderStyle = BorderStyle.None
+        k2_32.BorderStyle = BorderStyle.None
+        k2_33.BorderStyle = BorderStyle.None
+        k2_30.BorderStyle = BorderStyle.Fixed3D
+        karnisz.końcówka_2 = "radiator SWAROVSKI"
+        karnisz.końcówka_2_cena = 140
+    End Sub
+
+    Private Sub k2_31_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles k2_31.Click
+        k2_1.BorderStyle = BorderStyle.None
+        k2_2.BorderStyle = BorderStyle.None
+        k2_3.BorderStyle = BorderStyle.None
+        k2_4.BorderStyle = BorderStyle.None
+        k2_5.BorderStyle = BorderStyle.None
+        k2_6.BorderStyle = BorderStyle.None
+        k2_7.BorderStyle = BorderStyle.None
+        k2_8.BorderStyle = BorderStyle.None
+        k2_9.BorderStyle = BorderStyle.None
+        k2_10.BorderStyle = BorderStyle.None
+        k2_11.BorderStyle = BorderStyle.None
+        k2_12.BorderStyle = BorderStyle.None
+        k2_13.BorderStyle = BorderStyle.None
+        k2_14.BorderStyle = BorderStyle.None
+        k2_15.BorderStyle = BorderStyle.None
+        k2_16.BorderStyle = BorderStyle.None
+        k2_17.BorderStyle = BorderStyle.None
+        k2_18.BorderStyle = BorderStyle.None
+        k2_19.BorderStyle = BorderStyle.None
+        k2_20.BorderStyle = BorderStyle.None
+        k2_21.BorderStyle = BorderStyle.None
+        k2_22.BorderStyle = BorderStyle.None
+        k2_23.BorderStyle = BorderStyle.None
+        k2_24.BorderStyle = BorderStyle.None
+        k2_25.BorderStyle = BorderStyle.None
+        k2_26.BorderStyle = BorderStyle.None
+        k2_27.BorderStyle = BorderStyle.None
+        k2_28.BorderStyle = BorderStyle.None
+        k2_29.BorderStyle = BorderStyle.None
+        k2_30.BorderStyle = BorderStyle.None
+        k2_31.BorderStyle = BorderStyle.None
+        k2_32.BorderStyle = BorderStyle.None
+        k2_33.BorderStyle = BorderStyle.None
+        k2_31.BorderStyle = BorderStyle.Fixed3D
+        karnisz.końcówka_2 = "kula SWAROVSKI"
+        karnisz.końcówka_2_cena = 190
+    End Sub
+
+    Private Sub k2_32_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles k2_32.Click
+        k2_1.BorderStyle = BorderStyle.None
+        k2_2.BorderStyle = BorderStyle.None
+        k2_3.BorderStyle = BorderStyle.None
+        k2_4.BorderStyle = BorderStyle.None
+        k2_5.BorderStyle = BorderStyle.None
+        k2_6.BorderStyle = BorderStyle.None
+        k2_7.BorderStyle = BorderStyle.None
+        k2_8.BorderStyle = BorderStyle.None
+        k2_9.BorderStyle = BorderStyle.None
+        k2_10.BorderStyle = BorderStyle.None
+        k2_11.BorderStyle = BorderStyle.None
+        k2_12.BorderStyle = BorderStyle.None
+        k2_13.BorderStyle = BorderStyle.None
+        k2_14.BorderStyle = BorderStyle.None
+        k2_15.BorderStyle = BorderStyle.None
+        k2_16.BorderStyle = BorderStyle.None
+        k2_17.BorderStyle = BorderStyle.None
+        k2_18.BorderStyle = BorderStyle.None
+        k2_19.BorderStyle = BorderStyle.None
+        k2_20.BorderStyle = BorderStyle.None
+        k2_21.BorderStyle = BorderStyle.None
+        k2_22.BorderStyle = BorderStyle.None
+        k2_23.BorderStyle = BorderStyle.None
+        k2_24.BorderStyle = BorderStyle.None
+        k2_25.BorderStyle = BorderStyle.None
+        k2_26.BorderStyle = BorderStyle.None
+        k2_27.BorderStyle = BorderStyle.None
+        k2_28.BorderStyle = BorderStyle.None
+        k2_29.BorderStyle = BorderStyle.None
+        k2_30.BorderStyle = BorderStyle.None
+        k2_31.BorderStyle = BorderStyle.None
+        k2_32.BorderStyle = BorderStyle.None
+        k2_33.BorderStyle = BorderStyle.None
+        k2_32.BorderStyle = BorderStyle.Fixed3D
+        karnisz.końcówka_2 = "półkula SWAROVSKI"
+        karnisz.końcówka_2_cena = 160
+    End Sub
+
+
 End Class

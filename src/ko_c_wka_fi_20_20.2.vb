@@ -2,6 +2,606 @@ Partial Public Class końcówka_fi_20_20
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
+    ''' First rod, k1 to k14: the caps, prices and refusals of k2_1 to k2_14, except that the tube-only
+    ''' refusal follows this rod as in k17 (uchwyt_rodzaj 5 only).
+    ''' </summary>
+    Private Sub k1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles k1.Click
+        If karnisz.kolor = "poler" Then
+            MsgBox("dostępne kolor inox ; antico ; satyna", MsgBoxStyle.Information)
+            Exit Sub
+        ElseIf karnisz.uchwyt_rodzaj = 5 Then
+            MsgBox("dostępne na rurę", MsgBoxStyle.Information)
+            Exit Sub
+        End If
+        k1.BorderStyle = BorderStyle.None
+        k2.BorderStyle = BorderStyle.None
+        k3.BorderStyle = BorderStyle.None
+        k4.BorderStyle = BorderStyle.None
+        k5.BorderStyle = BorderStyle.None
+        k6.BorderStyle = BorderStyle.None
+        k7.BorderStyle = BorderStyle.None
+        k8.BorderStyle = BorderStyle.None
+        k9.BorderStyle = BorderStyle.None
+        k10.BorderStyle = BorderStyle.None
+        k11.BorderStyle = BorderStyle.None
+        k12.BorderStyle = BorderStyle.None
+        k13.BorderStyle = BorderStyle.None
+        k14.BorderStyle = BorderStyle.None
+        k15.BorderStyle = BorderStyle.None
+        k16.BorderStyle = BorderStyle.None
+        k17.BorderStyle = BorderStyle.None
+        k18.BorderStyle = BorderStyle.None
+        k19.BorderStyle = BorderStyle.None
+        k20.BorderStyle = BorderStyle.None
+        k21.BorderStyle = BorderStyle.None
+        k22.BorderStyle = BorderStyle.None
+        k23.BorderStyle = BorderStyle.None
+        k24.BorderStyle = BorderStyle.None
+        k25.BorderStyle = BorderStyle.None
+        k26.BorderStyle = BorderStyle.None
+        k27.BorderStyle = BorderStyle.None
+        k28.BorderStyle = BorderStyle.None
+        k29.BorderStyle = BorderStyle.None
+        k30.BorderStyle = BorderStyle.None
+        k31.BorderStyle = BorderStyle.None
+        k32.BorderStyle = BorderStyle.None
+        k33.BorderStyle = BorderStyle.None
+        k1.BorderStyle = BorderStyle.Fixed3D
+        karnisz.końcówka_1 = "zaślepka"
+        karnisz.końcówka_1_cena = 15
+    End Sub
+
+    Private Sub k2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles k2.Click
+        k1.BorderStyle = BorderStyle.None
+        k2.BorderStyle = BorderStyle.None
+        k3.BorderStyle = BorderStyle.None
+        k4.BorderStyle = BorderStyle.None
+        k5.BorderStyle = BorderStyle.None
+        k6.BorderStyle = BorderStyle.None
+        k7.BorderStyle = BorderStyle.None
+        k8.BorderStyle = BorderStyle.None
+        k9.BorderStyle = BorderStyle.None
+        k10.BorderStyle = BorderStyle.None
+        k11.BorderStyle = BorderStyle.None
+        k12.BorderStyle = BorderStyle.None
+        k13.BorderStyle = BorderStyle.None
+        k14.BorderStyle = BorderStyle.None
+        k15.BorderStyle = BorderStyle.None
+        k16.BorderStyle = BorderStyle.None
+        k17.BorderStyle = BorderStyle.None
+        k18.BorderStyle = BorderStyle.None
+        k19.BorderStyle = BorderStyle.None
+        k20.BorderStyle = BorderStyle.None
+        k21.BorderStyle = BorderStyle.None
+        k22.BorderStyle = BorderStyle.None
+        k23.BorderStyle = BorderStyle.None
+        k24.BorderStyle = BorderStyle.None
+        k25.BorderStyle = BorderStyle.None
+        k26.BorderStyle = BorderStyle.None
+        k27.BorderStyle = BorderStyle.None
+        k28.BorderStyle = BorderStyle.None
+        k29.BorderStyle = BorderStyle.None
+        k30.BorderStyle = BorderStyle.None
+        k31.BorderStyle = BorderStyle.None
+        k32.BorderStyle = BorderStyle.None
+        k33.BorderStyle = BorderStyle.None
+        k2.BorderStyle = BorderStyle.Fixed3D
+        karnisz.końcówka_1 = "walec"
+        karnisz.końcówka_1_cena = 15
+    End Sub
+
+    Private Sub k3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles k3.Click
+        k1.BorderStyle = BorderStyle.None
+        k2.BorderStyle = BorderStyle.None
+        k3.BorderStyle = BorderStyle.None
+        k4.BorderStyle = BorderStyle.None
+        k5.BorderStyle = BorderStyle.None
+        k6.BorderStyle = BorderStyle.None
+        k7.BorderStyle = BorderStyle.None
+        k8.BorderStyle = BorderStyle.None
+        k9.BorderStyle = BorderStyle.None
+        k10.BorderStyle = BorderStyle.None
+        k11.BorderStyle = BorderStyle.None
+        k12.BorderStyle = BorderStyle.None
+        k13.BorderStyle = BorderStyle.None
+        k14.BorderStyle = BorderStyle.None
+        k15.BorderStyle = BorderStyle.None
+        k16.BorderStyle = BorderStyle.None
+        k17.BorderStyle = BorderStyle.None
+        k18.BorderStyle = BorderStyle.None
+        k19.BorderStyle = BorderStyle.None
+        k20.BorderStyle = BorderStyle.None
+        k21.BorderStyle = BorderStyle.None
+        k22.BorderStyle = BorderStyle.None
+        k23.BorderStyle = BorderStyle.None
+        k24.BorderStyle = BorderStyle.None
+        k25.BorderStyle = BorderStyle.None
+        k26.BorderStyle = BorderStyle.None
+        k27.BorderStyle = BorderStyle.None
+        k28.BorderStyle = BorderStyle.None
+        k29.BorderStyle = BorderStyle.None
+        k30.BorderStyle = BorderStyle.None
+        k31.BorderStyle = BorderStyle.None
+        k32.BorderStyle = BorderStyle.None
+        k33.BorderStyle = BorderStyle.None
+        k3.BorderStyle = BorderStyle.Fixed3D
+        karnisz.końcówka_1 = "półkula"
+        karnisz.końcówka_1_cena = 40
+    End Sub
+
+    Private Sub k4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles k4.Click
+        k1.BorderStyle = BorderStyle.None
+        k2.BorderStyle = BorderStyle.None
+        k3.BorderStyle = BorderStyle.None
+        k4.BorderStyle = BorderStyle.None
+        k5.BorderStyle = BorderStyle.None
+        k6.BorderStyle = BorderStyle.None
+        k7.BorderStyle = BorderStyle.None
+        k8.BorderStyle = BorderStyle.None
+        k9.BorderStyle = BorderStyle.None
+        k10.BorderStyle = BorderStyle.None
+        k11.BorderStyle = BorderStyle.None
+        k12.BorderStyle = BorderStyle.None
+        k13.BorderStyle = BorderStyle.None
+        k14.BorderStyle = BorderStyle.None
+        k15.BorderStyle = BorderStyle.None
+        k16.BorderStyle = BorderStyle.None
+        k17.BorderStyle = BorderStyle.None
+        k18.BorderStyle = BorderStyle.None
+        k19.BorderStyle = BorderStyle.None
+        k20.BorderStyle = BorderStyle.None
+        k21.BorderStyle = BorderStyle.None
+        k22.BorderStyle = BorderStyle.None
+        k23.BorderStyle = BorderStyle.None
+        k24.BorderStyle = BorderStyle.None
+        k25.BorderStyle = BorderStyle.None
+        k26.BorderStyle = BorderStyle.None
+        k27.BorderStyle = BorderStyle.None
+        k28.BorderStyle = BorderStyle.None
+        k29.BorderStyle = BorderStyle.None
+        k30.BorderStyle = BorderStyle.None
+        k31.BorderStyle = BorderStyle.None
+        k32.BorderStyle = BorderStyle.None
+        k33.BorderStyle = BorderStyle.None
+        k4.BorderStyle = BorderStyle.Fixed3D
+        karnisz.końcówka_1 = "kula "
+        karnisz.końcówka_1_cena = 40
+    End Sub
+
+    Private Sub k5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles k5.Click
+        If karnisz.kolor = "poler" Then
+            MsgBox("dostępne kolor inox ; antico ; satyna", MsgBoxStyle.Information)
+            Exit Sub
+        End If
+        k1.BorderStyle = BorderStyle.None
+        k2.BorderStyle = BorderStyle.None
+        k3.BorderStyle = BorderStyle.None
+        k4.BorderStyle = BorderStyle.None
+        k5.BorderStyle = BorderStyle.None
+        k6.BorderStyle = BorderStyle.None
+        k7.BorderStyle = BorderStyle.None
+        k8.BorderStyle = BorderStyle.None
+        k9.BorderStyle = BorderStyle.None
+        k10.BorderStyle = BorderStyle.None
+        k11.BorderStyle = BorderStyle.None
+        k12.BorderStyle = BorderStyle.None
+        k13.BorderStyle = BorderStyle.None
+        k14.BorderStyle = BorderStyle.None
+        k15.BorderStyle = BorderStyle.None
+        k16.BorderStyle = BorderStyle.None
+        k17.BorderStyle = BorderStyle.None
+        k18.BorderStyle = BorderStyle.None
+        k19.BorderStyle = BorderStyle.None
+        k20.BorderStyle = BorderStyle.None
+        k21.BorderStyle = BorderStyle.None
+        k22.BorderStyle = BorderStyle.None
+        k23.BorderStyle = BorderStyle.None
+        k24.BorderStyle = BorderStyle.None
+        k25.BorderStyle = BorderStyle.None
+        k26.BorderStyle = BorderStyle.None
+        k27.BorderStyle = BorderStyle.None
+        k28.BorderStyle = BorderStyle.None
+        k29.BorderStyle = BorderStyle.None
+        k30.BorderStyle = BorderStyle.None
+        k31.BorderStyle = BorderStyle.None
+        k32.BorderStyle = BorderStyle.None
+        k33.BorderStyle = BorderStyle.None
+        k5.BorderStyle = BorderStyle.Fixed3D
+        karnisz.końcówka_1 = "stożek"
+        karnisz.końcówka_1_cena = 40
+    End Sub
+
+    Private Sub k6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles k6.Click
+        If karnisz.kolor = "poler" Then
+            MsgBox("dostępne kolor inox ; antico ; satyna", MsgBoxStyle.Information)
+            Exit Sub
+        End If
+        k1.BorderStyle = BorderStyle.None
+        k2.BorderStyle = BorderStyle.None
+        k3.BorderStyle = BorderStyle.None
+        k4.BorderStyle = BorderStyle.None
+        k5.BorderStyle = BorderStyle.None
+        k6.BorderStyle = BorderStyle.None
+        k7.BorderStyle = BorderStyle.None
+        k8.BorderStyle = BorderStyle.None
+        k9.BorderStyle = BorderStyle.None
+        k10.BorderStyle = BorderStyle.None
+        k11.BorderStyle = BorderStyle.None
+        k12.BorderStyle = BorderStyle.None
+        k13.BorderStyle = BorderStyle.None
+        k14.BorderStyle = BorderStyle.None
+        k15.BorderStyle = BorderStyle.None
+        k16.BorderStyle = BorderStyle.None
+        k17.BorderStyle = BorderStyle.None
+        k18.BorderStyle = BorderStyle.None
+        k19.BorderStyle = BorderStyle.None
+        k20.BorderStyle = BorderStyle.None
+        k21.BorderStyle = BorderStyle.None
+        k22.BorderStyle = BorderStyle.None
+        k23.BorderStyle = BorderStyle.None
+        k24.BorderStyle = BorderStyle.None
+        k25.BorderStyle = BorderStyle.None
+        k26.BorderStyle = BorderStyle.None
+        k27.BorderStyle = BorderStyle.None
+        k28.BorderStyle = BorderStyle.None
+        k29.BorderStyle = BorderStyle.None
+        k30.BorderStyle = BorderStyle.None
+        k31.BorderStyle = BorderStyle.None
+        k32.BorderStyle = BorderStyle.None
+        k33.BorderStyle = BorderStyle.None
+        k6.BorderStyle = BorderStyle.Fixed3D
+        karnisz.końcówka_1 = "łezka"
+        karnisz.końcówka_1_cena = 40
+    End Sub
+
+    Private Sub k7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles k7.Click
+        If karnisz.kolor = "poler" Then
+            MsgBox("dostępne kolor inox ; antico ; satyna", MsgBoxStyle.Information)
+            Exit Sub
+        End If
+        k1.BorderStyle = BorderStyle.None
+        k2.BorderStyle = BorderStyle.None
+        k3.BorderStyle = BorderStyle.None
+        k4.BorderStyle = BorderStyle.None
+        k5.BorderStyle = BorderStyle.None
+        k6.BorderStyle = BorderStyle.None
+        k7.BorderStyle = BorderStyle.None
+        k8.BorderStyle = BorderStyle.None
+        k9.BorderStyle = BorderStyle.None
+        k10.BorderStyle = BorderStyle.None
+        k11.BorderStyle = BorderStyle.None
+        k12.BorderStyle = BorderStyle.None
+        k13.BorderStyle = BorderStyle.None
+        k14.BorderStyle = BorderStyle.None
+        k15.BorderStyle = BorderStyle.None
+        k16.BorderStyle = BorderStyle.None
+        k17.BorderStyle = BorderStyle.None
+        k18.BorderStyle = BorderStyle.None
+        k19.BorderStyle = BorderStyle.None
+        k20.BorderStyle = BorderStyle.None
+        k21.BorderStyle = BorderStyle.None
+        k22.BorderStyle = BorderStyle.None
+        k23.BorderStyle = BorderStyle.None
+        k24.BorderStyle = BorderStyle.None
+        k25.BorderStyle = BorderStyle.None
+        k26.BorderStyle = BorderStyle.None
+        k27.BorderStyle = BorderStyle.None
+        k28.BorderStyle = BorderStyle.None
+        k29.BorderStyle = BorderStyle.None
+        k30.BorderStyle = BorderStyle.None
+        k31.BorderStyle = BorderStyle.None
+        k32.BorderStyle = BorderStyle.None
+        k33.BorderStyle = BorderStyle.None
+        k7.BorderStyle = BorderStyle.Fixed3D
+        karnisz.końcówka_1 = "trapez"
+        karnisz.końcówka_1_cena = 40
+    End Sub
+
+    Private Sub k8_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles k8.Click
+        If karnisz.kolor = "poler" Then
+            MsgBox("dostępne kolor inox ; antico ; satyna", MsgBoxStyle.Information)
+            Exit Sub
+        End If
+        k1.BorderStyle = BorderStyle.None
+        k2.BorderStyle = BorderStyle.None
+        k3.BorderStyle = BorderStyle.None
+        k4.BorderStyle = BorderStyle.None
+        k5.BorderStyle = BorderStyle.None
+        k6.BorderStyle = BorderStyle.None
+        k7.BorderStyle = BorderStyle.None
+        k8.BorderStyle = BorderStyle.None
+        k9.BorderStyle = BorderStyle.None
+        k10.BorderStyle = BorderStyle.None
+        k11.BorderStyle = BorderStyle.None
+        k12.BorderStyle = BorderStyle.None
+        k13.BorderStyle = BorderStyle.None
+        k14.BorderStyle = BorderStyle.None
+        k15.BorderStyle = BorderStyle.None
+        k16.BorderStyle = BorderStyle.None
+        k17.BorderStyle = BorderStyle.None
+        k18.BorderStyle = BorderStyle.None
+        k19.BorderStyle = BorderStyle.None
+        k20.BorderStyle = BorderStyle.None
+        k21.BorderStyle = BorderStyle.None
+        k22.BorderStyle = BorderStyle.None
+        k23.BorderStyle = BorderStyle.None
+        k24.BorderStyle = BorderStyle.None
+        k25.BorderStyle = BorderStyle.None
+        k26.BorderStyle = BorderStyle.None
+        k27.BorderStyle = BorderStyle.None
+        k28.BorderStyle = BorderStyle.None
+        k29.BorderStyle = BorderStyle.None
+        k30.BorderStyle = BorderStyle.None
+        k31.BorderStyle = BorderStyle.None
+        k32.BorderStyle = BorderStyle.None
+        k33.BorderStyle = BorderStyle.None
+        k8.BorderStyle = BorderStyle.Fixed3D
+        karnisz.końcówka_1 = "trapez ozdobny"
+        karnisz.końcówka_1_cena = 40
+    End Sub
+
+    Private Sub k9_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles k9.Click
+        If karnisz.kolor = "poler" Then
+            MsgBox("dostępne kolor inox ; antico ; satyna", MsgBoxStyle.Information)
+            Exit Sub
+        End If
+        k1.BorderStyle = BorderStyle.None
+        k2.BorderStyle = BorderStyle.None
+        k3.BorderStyle = BorderStyle.None
+        k4.BorderStyle = BorderStyle.None
+        k5.BorderStyle = BorderStyle.None
+        k6.BorderStyle = BorderStyle.None
+        k7.BorderStyle = BorderStyle.None
+        k8.BorderStyle = BorderStyle.None
+        k9.BorderStyle = BorderStyle.None
+        k10.BorderStyle = BorderStyle.None
+        k11.BorderStyle = BorderStyle.None
+        k12.BorderStyle = BorderStyle.None
+        k13.BorderStyle = BorderStyle.None
+        k14.BorderStyle = BorderStyle.None
+        k15.BorderStyle = BorderStyle.None
+        k16.BorderStyle = BorderStyle.None
+        k17.BorderStyle = BorderStyle.None
+        k18.BorderStyle = BorderStyle.None
+        k19.BorderStyle = BorderStyle.None
+        k20.BorderStyle = BorderStyle.None
+        k21.BorderStyle = BorderStyle.None
+        k22.BorderStyle = BorderStyle.None
+        k23.BorderStyle = BorderStyle.None
+        k24.BorderStyle = BorderStyle.None
+        k25.BorderStyle = BorderStyle.None
+        k26.BorderStyle = BorderStyle.None
+        k27.BorderStyle = BorderStyle.None
+        k28.BorderStyle = BorderStyle.None
+        k29.BorderStyle = BorderStyle.None
+        k30.BorderStyle = BorderStyle.None
+        k31.BorderStyle = BorderStyle.None
+        k32.BorderStyle = BorderStyle.None
+        k33.BorderStyle = BorderStyle.None
+        k9.BorderStyle = BorderStyle.Fixed3D
+        karnisz.końcówka_1 = "prostokąt"
+        karnisz.końcówka_1_cena = 40
+    End Sub
+
+    Private Sub k10_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles k10.Click
+        If karnisz.kolor = "poler" Then
+            MsgBox("dostępne kolor inox ; antico ; satyna", MsgBoxStyle.Information)
+            Exit Sub
+        End If
+        k1.BorderStyle = BorderStyle.None
+        k2.BorderStyle = BorderStyle.None
+        k3.BorderStyle = BorderStyle.None
+        k4.BorderStyle = BorderStyle.None
+        k5.BorderStyle = BorderStyle.None
+        k6.BorderStyle = BorderStyle.None
+        k7.BorderStyle = BorderStyle.None
+        k8.BorderStyle = BorderStyle.None
+        k9.BorderStyle = BorderStyle.None
+        k10.BorderStyle = BorderStyle.None
+        k11.BorderStyle = BorderStyle.None
+        k12.BorderStyle = BorderStyle.None
+        k13.BorderStyle = BorderStyle.None
+        k14.BorderStyle = BorderStyle.None
+        k15.BorderStyle = BorderStyle.None
+        k16.BorderStyle = BorderStyle.None
+        k17.BorderStyle = BorderStyle.None
+        k18.BorderStyle = BorderStyle.None
+        k19.BorderStyle = BorderStyle.None
+        k20.BorderStyle = BorderStyle.None
+        k21.BorderStyle = BorderStyle.None
+        k22.BorderStyle = BorderStyle.None
+        k23.BorderStyle = BorderStyle.None
+        k24.BorderStyle = BorderStyle.None
+        k25.BorderStyle = BorderStyle.None
+        k26.BorderStyle = BorderStyle.None
+        k27.BorderStyle = BorderStyle.None
+        k28.BorderStyle = BorderStyle.None
+        k29.BorderStyle = BorderStyle.None
+        k30.BorderStyle = BorderStyle.None
+        k31.BorderStyle = BorderStyle.None
+        k32.BorderStyle = BorderStyle.None
+        k33.BorderStyle = BorderStyle.None
+        k10.BorderStyle = BorderStyle.Fixed3D
+        karnisz.końcówka_1 = "trójkąt"
+        karnisz.końcówka_1_cena = 40
+    End Sub
+
+    Private Sub k11_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles k11.Click
+        If karnisz.kolor = "poler" Then
+            MsgBox("dostępne kolor inox ; antico ; satyna", MsgBoxStyle.Information)
+            Exit Sub
+        End If
+        k1.BorderStyle = BorderStyle.None
+        k2.BorderStyle = BorderStyle.None
+        k3.BorderStyle = BorderStyle.None
+        k4.BorderStyle = BorderStyle.None
+        k5.BorderStyle = BorderStyle.None
+        k6.BorderStyle = BorderStyle.None
+        k7.BorderStyle = BorderStyle.None
+        k8.BorderStyle = BorderStyle.None
+        k9.BorderStyle = BorderStyle.None
+        k10.BorderStyle = BorderStyle.None
+        k11.BorderStyle = BorderStyle.None
+        k12.BorderStyle = BorderStyle.None
+        k13.BorderStyle = BorderStyle.None
+        k14.BorderStyle = BorderStyle.None
+        k15.BorderStyle = BorderStyle.None
+        k16.BorderStyle = BorderStyle.None
+        k17.BorderStyle = BorderStyle.None
+        k18.BorderStyle = BorderStyle.None
+        k19.BorderStyle = BorderStyle.None
+        k20.BorderStyle = BorderStyle.None
+        k21.BorderStyle = BorderStyle.None
+        k22.BorderStyle = BorderStyle.None
+        k23.BorderStyle = BorderStyle.None
+        k24.BorderStyle = BorderStyle.None
+        k25.BorderStyle = BorderStyle.None
+        k26.BorderStyle = BorderStyle.None
+        k27.BorderStyle = BorderStyle.None
+        k28.BorderStyle = BorderStyle.None
+        k29.BorderStyle = BorderStyle.None
+        k30.BorderStyle = BorderStyle.None
+        k31.BorderStyle = BorderStyle.None
+        k32.BorderStyle = BorderStyle.None
+        k33.BorderStyle = BorderStyle.None
+        k11.BorderStyle = BorderStyle.Fixed3D
+        karnisz.końcówka_1 = "romb"
+        karnisz.końcówka_1_cena = 40
+    End Sub
+
+    Private Sub k12_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles k12.Click
+        If karnisz.kolor = "poler" Then
+            MsgBox("dostępne kolor inox ; antico ; satyna", MsgBoxStyle.Information)
+            Exit Sub
+        End If
+        k1.BorderStyle = BorderStyle.None
+        k2.BorderStyle = BorderStyle.None
+        k3.BorderStyle = BorderStyle.None
+        k4.BorderStyle = BorderStyle.None
+        k5.BorderStyle = BorderStyle.None
+        k6.BorderStyle = BorderStyle.None
+        k7.BorderStyle = BorderStyle.None
+        k8.BorderStyle = BorderStyle.None
+        k9.BorderStyle = BorderStyle.None
+        k10.BorderStyle = BorderStyle.None
+        k11.BorderStyle = BorderStyle.None
+        k12.BorderStyle = BorderStyle.None
+        k13.BorderStyle = BorderStyle.None
+        k14.BorderStyle = BorderStyle.None
+        k15.BorderStyle = BorderStyle.None
+        k16.BorderStyle = BorderStyle.None
+        k17.BorderStyle = BorderStyle.None
+        k18.BorderStyle = BorderStyle.None
+        k19.BorderStyle = BorderStyle.None
+        k20.BorderStyle = BorderStyle.None
+        k21.BorderStyle = BorderStyle.None
+        k22.BorderStyle = BorderStyle.None
+        k23.BorderStyle = BorderStyle.None
+        k24.BorderStyle = BorderStyle.None
+        k25.BorderStyle = BorderStyle.None
+        k26.BorderStyle = BorderStyle.None
+        k27.BorderStyle = BorderStyle.None
+        k28.BorderStyle = BorderStyle.None
+        k29.BorderStyle = BorderStyle.None
+        k30.BorderStyle = BorderStyle.None
+        k31.BorderStyle = BorderStyle.None
+        k32.BorderStyle = BorderStyle.None
+        k33.BorderStyle = BorderStyle.None
+        k12.BorderStyle = BorderStyle.Fixed3D
+        karnisz.końcówka_1 = "radiator"
+        karnisz.końcówka_1_cena = 40
+    End Sub
+
+    Private Sub k13_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles k13.Click
+        If karnisz.moduł = "techno_proste" Then
+            MsgBox("dostępne w kolekcji CLASSIC ; ART-DECO" & vbLf & "kolor poler antico ; satyna", MsgBoxStyle.Information)
+            Exit Sub
+        End If
+        k1.BorderStyle = BorderStyle.None
+        k2.BorderStyle = BorderStyle.None
+        k3.BorderStyle = BorderStyle.None
+        k4.BorderStyle = BorderStyle.None
+        k5.BorderStyle = BorderStyle.None
+        k6.BorderStyle = BorderStyle.None
+        k7.BorderStyle = BorderStyle.None
+        k8.BorderStyle = BorderStyle.None
+        k9.BorderStyle = BorderStyle.None
+        k10.BorderStyle = BorderStyle.None
+        k11.BorderStyle = BorderStyle.None
+        k12.BorderStyle = BorderStyle.None
+        k13.BorderStyle = BorderStyle.None
+        k14.BorderStyle = BorderStyle.None
+        k15.BorderStyle = BorderStyle.None
+        k16.BorderStyle = BorderStyle.None
+        k17.BorderStyle = BorderStyle.None
+        k18.BorderStyle = BorderStyle.None
+        k19.BorderStyle = BorderStyle.None
+        k20.BorderStyle = BorderStyle.None
+        k21.BorderStyle = BorderStyle.None
+        k22.BorderStyle = BorderStyle.None
+        k23.BorderStyle = BorderStyle.None
+        k24.BorderStyle = BorderStyle.None
+        k25.BorderStyle = BorderStyle.None
+        k26.BorderStyle = BorderStyle.None
+        k27.BorderStyle = BorderStyle.None
+        k28.BorderStyle = BorderStyle.None
+        k29.BorderStyle = BorderStyle.None
+        k30.BorderStyle = BorderStyle.None
+        k31.BorderStyle = BorderStyle.None
+        k32.BorderStyle = BorderStyle.None
+        k33.BorderStyle = BorderStyle.None
+        k13.BorderStyle = BorderStyle.Fixed3D
+        karnisz.końcówka_1 = "ozdobna talia"
+        karnisz.końcówka_1_cena = 40
+    End Sub
+
+    Private Sub k14_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles k14.Click
+        If karnisz.moduł = "techno_proste" Then
+            MsgBox("dostępne w kolekcji CLASSIC ; ART-DECO" & vbLf & "kolor antico ; satyna", MsgBoxStyle.Information)
+            Exit Sub
+        ElseIf karnisz.uchwyt_rodzaj = 5 Then
+            MsgBox("dostępne na rurę", MsgBoxStyle.Information)
+            Exit Sub
+        End If
+        k1.BorderStyle = BorderStyle.None
+        k2.BorderStyle = BorderStyle.None
+        k3.BorderStyle = BorderStyle.None
+        k4.BorderStyle = BorderStyle.None
+        k5.BorderStyle = BorderStyle.None
+        k6.BorderStyle = BorderStyle.None
+        k7.BorderStyle = BorderStyle.None
+        k8.BorderStyle = BorderStyle.None
+        k9.BorderStyle = BorderStyle.None
+        k10.BorderStyle = BorderStyle.None
+        k11.BorderStyle = BorderStyle.None
+        k12.BorderStyle = BorderStyle.None
+        k13.BorderStyle = BorderStyle.None
+        k14.BorderStyle = BorderStyle.None
+        k15.BorderStyle = BorderStyle.None
+        k16.BorderStyle = BorderStyle.None
+        k17.BorderStyle = BorderStyle.None
+        k18.BorderStyle = BorderStyle.None
+        k19.BorderStyle = BorderStyle.None
+        k20.BorderStyle = BorderStyle.None
+        k21.BorderStyle = BorderStyle.None
+        k22.BorderStyle = BorderStyle.None
+        k23.BorderStyle = BorderStyle.None
+        k24.BorderStyle = BorderStyle.None
+        k25.BorderStyle = BorderStyle.None
+        k26.BorderStyle = BorderStyle.None
+        k27.BorderStyle = BorderStyle.None
+        k28.BorderStyle = BorderStyle.None
+        k29.BorderStyle = BorderStyle.None
+        k30.BorderStyle = BorderStyle.None
+        k31.BorderStyle = BorderStyle.None
+        k32.BorderStyle = BorderStyle.None
+        k33.BorderStyle = BorderStyle.None
+        k14.BorderStyle = BorderStyle.Fixed3D
+        karnisz.końcówka_1 = "średnia ozdobna"
+        karnisz.końcówka_1_cena = 15
+    End Sub
+
+    ''' <summary>
     ''' Talia art-deco cap, price 40. It is refused in the "techno_proste" module and in colour
     ''' "poler". The module is tested first, so its notice is the one shown when both apply.
     ''' </summary>
