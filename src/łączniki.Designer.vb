@@ -24,6 +24,7 @@ Partial Class łączniki
         Me.RadioButton2 = New System.Windows.Forms.RadioButton
         Me.Label3 = New System.Windows.Forms.Label
         Me.Label4 = New System.Windows.Forms.Label
+        Me.Button1 = New System.Windows.Forms.Button
         Me.SuspendLayout()
         '
         'RadioButton1
@@ -74,11 +75,20 @@ Partial Class łączniki
         Me.Label4.TabIndex = 5
         Me.Label4.Text = ""
         '
+        'Button1
+        '
+        Me.Button1.Location = New System.Drawing.Point(280, 75)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(110, 25)
+        Me.Button1.TabIndex = 6
+        Me.Button1.Text = "zatwierdź"
+        '
         'łączniki
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(404, 110)
+        Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.Label4)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.RadioButton2)
@@ -97,4 +107,5 @@ Partial Class łączniki
     Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Button1 As System.Windows.Forms.Button
 End Class
