@@ -62,6 +62,8 @@ Public Class KarniszTests
                       Kliknij(wycena.Button2)
                       Dim końcówki = Okna.końcówka_fi_20_20
                       Assert.True(końcówki.Visible)
+                      Assert.Equal("rura ø 20, pierwsza", końcówki.rura1Label.Text)
+                      Assert.Equal("szyna ø 20, druga", końcówki.rura2Label.Text)
                       Kliknij(końcówki.k16)
                       Kliknij(końcówki.k2_15)
                       Kliknij(końcówki.Button2)
