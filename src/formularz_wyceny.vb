@@ -96,6 +96,7 @@ Public Class formularz_wyceny
 
     Private Sub rabat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         karnisz.cena_zestawu = cena_zestawu_txt.Text
+        rabat_wyliczenie.Close()
         rabat_wyliczenie.Show()
     End Sub
 

@@ -55,6 +55,7 @@ Public Class modern_40_80
 
     Private Sub rabat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         karnisz.cena_zestawu = cena_zestawu_txt.Text
+        rabat_wyliczenie.Close()
         rabat_wyliczenie.Show()
     End Sub
 

@@ -4,7 +4,7 @@ Public Class rabat_wyliczenie
     End Sub
 
 
-    Private Sub rabat_w_procentach_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rabat_w_procentach_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rabat_w_procentach.TextChanged
         brutto_zł.Text = karnisz.cena_zestawu
         netto_zł.Text = Math.Round(karnisz.cena_zestawu / 1.22, 2)
 
