@@ -47,6 +47,7 @@ Public Class formularz_wyceny
 
     Private Sub uchwyt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If Not wybór_zapisany() Then Exit Sub
+        If gięcie = 0 Then końcówki_wyczyść()
         Dim okno As Form = okno_uchwytu()
         AddHandler okno.FormClosed, AddressOf uchwyt_zamknięty
         okno.Show()
@@ -58,6 +59,7 @@ Public Class formularz_wyceny
     ''' </summary>
     Private Sub końcówki_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         If Not wybór_zapisany() Then Exit Sub
+        końcówki_wyczyść()
         Select Case karnisz.średnica
             Case "ø 12"
                 końcówka_techno_fi_12.Show()
@@ -76,6 +78,15 @@ Public Class formularz_wyceny
             Case "ø 30/20"
                 końcówka_fi_30_20.Show()
         End Select
+    End Sub
+
+    ''' <summary>
+    ''' Nowy wybór zaczyna nową wycenę: końcówki poprzedniej nie liczą się do ceny zestawu.
+    ''' </summary>
+    Private Sub końcówki_wyczyść()
+        For Each pole As TextBox In {końcówka_1_txt, końcówka_1_ilość_txt, końcówka_1_cena_txt, końcówka_2_txt, końcówka_2_ilość_txt, końcówka_2_cena_txt}
+            pole.Clear()
+        Next
     End Sub
 
     ''' <summary>

@@ -78,6 +78,17 @@ Public Class KarniszTests
                       Kliknij(wycena.Button3)
                       Assert.True(Okna.rabat_wyliczenie.Visible)
                       Assert.Equal(110D, karnisz.cena_zestawu)
+
+                      ' druga wycena w tym oknie: jedna rura, końcówki przed uchwytem
+                      Wybierz(wycena, "pojedynczy rura", "antico", "ø 16")
+                      Kliknij(wycena.Button2)
+                      Kliknij(Okna.końcówka_techno_fi_16.k1)
+                      Kliknij(Okna.końcówka_techno_fi_16.Button2)
+                      Kliknij(wycena.Button1)
+                      Kliknij(Okna.uchwyt_poj_rura_techno.PictureBox1)
+                      Okna.uchwyt_poj_rura_techno.uchwyt_dł_ComboBox1.SelectedItem = "L=40"
+                      Kliknij(Okna.uchwyt_poj_rura_techno.Button1)
+                      Assert.Equal({"kóla", "", "", "70"}, {wycena.końcówka_1_txt.Text, wycena.końcówka_2_txt.Text, wycena.końcówka_2_cena_txt.Text, wycena.cena_zestawu_txt.Text})
                   End Sub)
     End Sub
 

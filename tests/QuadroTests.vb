@@ -58,6 +58,16 @@ Public Class QuadroTests
                       Assert.Equal("kwadrat nakładany SWAROVSKI", wycena.końcówka_2_txt.Text)
                       Assert.Equal("380", wycena.końcówka_2_cena_txt.Text)
                       Assert.Equal("520", wycena.cena_zestawu_txt.Text)
+
+                      ' druga wycena w tym oknie: jedna końcówka
+                      wycena.ComboBox1.SelectedItem = "pojedynczy"
+                      Kliknij(wycena.Button1)
+                      Kliknij(Okna.uchwyt_quadro_poj.PictureBox1)
+                      Okna.uchwyt_quadro_poj.uchwyt_dł_ComboBox1.SelectedItem = "L=120"
+                      Kliknij(Okna.uchwyt_quadro_poj.Button1)
+                      Kliknij(Okna.końcówka_quadro_20.k1)
+                      Kliknij(Okna.końcówka_quadro_20.Button2)
+                      Assert.Equal({"zaślepka", "", "", "70"}, {wycena.końcówka_1_txt.Text, wycena.końcówka_2_txt.Text, wycena.końcówka_2_cena_txt.Text, wycena.cena_zestawu_txt.Text})
                   End Sub)
     End Sub
 
