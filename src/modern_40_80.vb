@@ -19,6 +19,9 @@ Public Class modern_40_80
         karnisz.moduł = Name
         karnisz.modern_text = If(modern_40_o.Checked, modern_40_o.Text, modern_80_o.Text)
         karnisz.uchwyt_rodzaj = If(ComboBox1.SelectedIndex = 0, 1, If(ComboBox1.SelectedIndex < 3, 2, 3))
+        ' okno końcówki kończy wybór; pod Xvfb bez menedżera okien Activated nie przychodzi
+        AddHandler końcówka_modern_40.FormClosed, AddressOf modern_40_80_Activated
+        AddHandler końcówka_modern_80.FormClosed, AddressOf modern_40_80_Activated
         Select Case ComboBox1.SelectedIndex
             Case 0
                 uchwyt_modern_poj.Show()
@@ -36,8 +39,8 @@ Public Class modern_40_80
     End Sub
 
     ''' <summary>
-    ''' Po zamknięciu okien uchwytu, łączników i końcówki pokazuje ich wybór; cena zestawu to cena
-    ''' pary końcówek.
+    ''' Po zamknięciu okien uchwytu, łączników i końcówki (także z FormClosed okna końcówki) pokazuje
+    ''' ich wybór; cena zestawu to cena pary końcówek.
     ''' </summary>
     Private Sub modern_40_80_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Activated
         If karnisz.moduł = Name Then

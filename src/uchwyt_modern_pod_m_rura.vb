@@ -107,8 +107,10 @@ Public Class uchwyt_modern_pod_m_rura
         ' second because no length can be picked before a type.
         If uchwyt_opis_txt.Text = "" Then
             MsgBox("proszę wybrać typ uchwytu", vbInformation)
+            Exit Sub
         ElseIf uchwyt_dł_txt.Text = "L= ?" Then
             MsgBox("proszę wybrać długość uchwytu L=", vbInformation)
+            Exit Sub
         Else
             ' Both values are stored as the displayed text, so uchwyt_dł holds a string such as
             ' "L=80", not a number.

@@ -114,8 +114,10 @@ Public Class uchwyt_modern_pod_m_szyna
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If uchwyt_opis_txt.Text = "" Then
             MsgBox("proszę wybrać typ uchwytu", 64 + 0)
+            Exit Sub
         ElseIf uchwyt_dł_txt.Text = "L= ?" Then
             MsgBox("proszę wybrać długość uchwytu L=", 64 + 0)
+            Exit Sub
 
         Else
             ' The description already carries karnisz.modern_text, appended when the picture was

@@ -91,8 +91,10 @@ Public Class uchwyt_modern_potr_m_rura_rura
         ' sees only the type message.
         If uchwyt_opis_txt.Text = "" Then
             MsgBox("proszę wybrać typ uchwytu", MsgBoxStyle.Information)
+            Exit Sub
         ElseIf uchwyt_dł_txt.Text = "L= ?" Then
             MsgBox("proszę wybrać długość uchwytu L=", MsgBoxStyle.Information)
+            Exit Sub
         Else
             ' Both shared values are plain label text. The length keeps its "L=" prefix, e.g.
             ' "L=120".

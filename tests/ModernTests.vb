@@ -3,8 +3,8 @@ Imports wycena_łuku
 Public Class ModernTests
 
     ''' <summary>
-    ''' MODERN 40, 350 cm, uchwyt pojedynczy ścienny L=80: jeden podział 2 x 175cm, końcówka
-    ''' potwierdzona wraca do formularza z ceną pary jako ceną zestawu, a rabat liczy od niej.
+    ''' MODERN 40, 350 cm, uchwyt pojedynczy ścienny L=80: jeden podział 2 x 175cm; po zamknięciu
+    ''' okna końcówki formularz pokazuje wybór z ceną pary jako ceną zestawu, a rabat liczy od niej.
     ''' </summary>
     <Fact>
     Sub Modern_40_350_uchwyt_ścienny_do_ceny_i_rabatu()
@@ -30,7 +30,6 @@ Public Class ModernTests
                       Kliknij(końcówka.k2)
                       Kliknij(końcówka.Button2)
                       Assert.False(końcówka.Visible)
-                      GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(okno, {EventArgs.Empty})
                       Assert.Equal("uchwyt ścienny  MODERN 40", okno.uchwyt_opis_txt.Text)
                       Assert.Equal("L=80", okno.uchwyt_dł_txt.Text)
                       Assert.Equal("2 x 175cm", okno.rura_ilość_txt.Text)
@@ -47,7 +46,7 @@ Public Class ModernTests
 
     ''' <summary>
     ''' MODERN 80, 300 cm, uchwyt podwójny modern / rura: łączniki proponują dwa podziały, a wybrany
-    ''' drugi trafia do karnisz i otwiera końcówki MODERN 80.
+    ''' drugi trafia do karnisz, otwiera końcówki MODERN 80 i po nich wraca do formularza.
     ''' </summary>
     <Fact>
     Sub Modern_80_300_wybór_podziału_w_łącznikach()
@@ -74,12 +73,17 @@ Public Class ModernTests
                       Assert.Equal("2 x 150cm", karnisz.rura_ilość_text)
                       Assert.Equal("3", karnisz.ilość_uchwytów)
                       Assert.Equal("1", karnisz.ilość_łączników)
-                      Assert.True(Okna.końcówka_modern_80.Visible)
+                      Dim końcówka = Okna.końcówka_modern_80
+                      Assert.True(końcówka.Visible)
+                      Kliknij(końcówka.k2)
+                      Kliknij(końcówka.Button2)
+                      Assert.Equal({"2 x 150cm", "3", "1"}, {okno.rura_ilość_txt.Text, okno.ilość_uchwytów_txt.Text, okno.ilość_łączników_txt.Text})
+                      Assert.Equal({"końcówka CRYSTALLIZED MODERN 80 kolor INOX", "180"}, {okno.końcówka_1_txt.Text, okno.cena_zestawu_txt.Text})
                   End Sub)
     End Sub
 
     ''' <summary>
-    ''' Odmowy formularza i łączników bez wyboru; zaczep rolety zwijanej tylko przy uchwycie ściennym
+    ''' Odmowy formularza, trzech okien uchwytów i łączników bez wyboru; zaczep rolety zwijanej tylko przy uchwycie ściennym
     ''' L=50; uchwyt uniwersalny chowa i odznacza uchwyt rolety rzymskiej.
     ''' </summary>
     <Fact>
@@ -91,6 +95,19 @@ Public Class ModernTests
                       okno.ComboBox4.SelectedItem = "350"
                       Assert.Equal({"proszę wybrać rodzaj uchwytu"}, Komunikaty(Sub() Kliknij(okno.Button1)))
                       Assert.Equal(1, Application.OpenForms.Count)
+
+                      ' bez typu albo bez długości uchwytu tylko komunikat; nic dalej się nie otwiera
+                      Dim uchwyty As Form() = {Okna.uchwyt_modern_pod_m_rura, Okna.uchwyt_modern_pod_m_szyna, Okna.uchwyt_modern_potr_m_rura_rura}
+                      For i = 1 To 3
+                          okno.ComboBox1.SelectedIndex = i
+                          Kliknij(okno.Button1)
+                          Dim zatwierdź = uchwyty(i - 1).Controls("Button1")
+                          Assert.Equal({"proszę wybrać typ uchwytu"}, Komunikaty(Sub() Kliknij(zatwierdź)))
+                          Kliknij(uchwyty(i - 1).Controls("PictureBox1"))
+                          Assert.Equal({"proszę wybrać długość uchwytu L="}, Komunikaty(Sub() Kliknij(zatwierdź)))
+                          Assert.Equal(2, Application.OpenForms.Count)
+                          uchwyty(i - 1).Close()
+                      Next
                       okno.ComboBox1.SelectedItem = "pojedynczy"
 
                       For Each długość In {"L=50", "L=80"}
