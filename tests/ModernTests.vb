@@ -83,8 +83,8 @@ Public Class ModernTests
     End Sub
 
     ''' <summary>
-    ''' Odmowy formularza, trzech okien uchwytów i łączników bez wyboru; zaczep rolety zwijanej tylko przy uchwycie ściennym
-    ''' L=50; uchwyt uniwersalny chowa i odznacza uchwyt rolety rzymskiej.
+    ''' Odmowy formularza, trzech okien uchwytów i łączników bez wyboru; zaczep rolety zwijanej
+    ''' tylko przy uchwycie ściennym L=50; uchwyt uniwersalny chowa i odznacza uchwyt rolety rzymskiej.
     ''' </summary>
     <Fact>
     Sub Modern_odmowy_i_opcje_rolet()
