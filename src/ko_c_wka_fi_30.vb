@@ -679,7 +679,6 @@ Public Class końcówka_fi_30
         If karnisz.kolor = "poler" Then
             z5.BackColor = Color.Red
             z6.BackColor = Color.Red
-            z15.BackColor = Color.Red
         End If
 
         ' This block runs after the colour block and only adds more red. For a techno_proste rod
