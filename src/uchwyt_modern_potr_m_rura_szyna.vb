@@ -223,11 +223,11 @@ Public Class uchwyt_modern_potr_m_rura_szyna
                             końcówka_modern_80.Show()
                         End If
                     Case "450"
-                        ' 2 x 225cm totals 450. This entry records 2 connectors for its two
+                        ' 2 x 225cm totals 450. This entry records 1 connector for its two
                         ' pieces.
                         karnisz.rura_ilość_text = "2 x 225cm"
                         karnisz.ilość_uchwytów = 3
-                        karnisz.ilość_łączników = 2
+                        karnisz.ilość_łączników = 1
                         If modern_40_80.modern_40_o.Checked = True Then
                             końcówka_modern_40.Show()
                         Else
@@ -403,7 +403,7 @@ Public Class uchwyt_modern_potr_m_rura_szyna
                     Case "450"
                         karnisz.rura_ilość_text = "2 x 225cm"
                         karnisz.ilość_uchwytów = 3
-                        karnisz.ilość_łączników = 2
+                        karnisz.ilość_łączników = 1
                         If modern_40_80.modern_40_o.Checked = True Then
                             końcówka_modern_40.Show()
                         Else
@@ -570,7 +570,7 @@ Public Class uchwyt_modern_potr_m_rura_szyna
                     Case "450"
                         karnisz.rura_ilość_text = "2 x 225cm"
                         karnisz.ilość_uchwytów = 3
-                        karnisz.ilość_łączników = 2
+                        karnisz.ilość_łączników = 1
                         If modern_40_80.modern_40_o.Checked = True Then
                             końcówka_modern_40.Show()
                         Else
