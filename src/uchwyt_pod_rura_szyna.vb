@@ -110,7 +110,7 @@ Public Class uchwyt_pod_rura_szyna
         If karnisz.gięcie = 0 Then
             If karnisz.średnica = "ø 12" Then
                 końcówka_techno_fi_12.Show()
-                końcówka_fi_20.rodzaj_końcówki_1_txt.Text = ""
+                końcówka_techno_fi_12.rodzaj_końcówki_1_txt.Text = ""
             End If
             If karnisz.średnica = "ø 16" Then
                 końcówka_techno_fi_16.Show()
