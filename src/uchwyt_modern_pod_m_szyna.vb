@@ -231,7 +231,7 @@ Public Class uchwyt_modern_pod_m_szyna
                     Case "450"
                         karnisz.rura_ilość_text = "2 x 225cm"
                         karnisz.ilość_uchwytów = 3
-                        karnisz.ilość_łączników = 2
+                        karnisz.ilość_łączników = 1
 
                         If modern_40_80.modern_40_o.Checked = True Then
                             końcówka_modern_40.Show()
@@ -449,7 +449,7 @@ Public Class uchwyt_modern_pod_m_szyna
                     Case "450"
                         karnisz.rura_ilość_text = "2 x 225cm"
                         karnisz.ilość_uchwytów = 3
-                        karnisz.ilość_łączników = 2
+                        karnisz.ilość_łączników = 1
 
                         If modern_40_80.modern_40_o.Checked = True Then
                             końcówka_modern_40.Show()
@@ -663,7 +663,7 @@ Public Class uchwyt_modern_pod_m_szyna
                     Case "450"
                         karnisz.rura_ilość_text = "2 x 225cm"
                         karnisz.ilość_uchwytów = 3
-                        karnisz.ilość_łączników = 2
+                        karnisz.ilość_łączników = 1
 
                         If modern_40_80.modern_40_o.Checked = True Then
                             końcówka_modern_40.Show()

@@ -174,13 +174,12 @@ Public Class uchwyt_modern_potr_m_rura_rura
                         ilość_uchwytów = 3
                         ilość_łączników = 1
                         If modern_40_80.modern_40_o.Checked = True Then końcówka_modern_40.Show() Else końcówka_modern_80.Show()
-                    ' 2 x 225 = 450. Note that this sets 2 connectors, while the other two-segment
-                    ' cases set 1.
+                    ' 2 x 225 = 450. Two segments are joined by one connector.
                     Case "450"
                         '1Obw. 2 x 225 cm
                         rura_ilość_text = "2 x 225cm"
                         ilość_uchwytów = 3
-                        ilość_łączników = 2
+                        ilość_łączników = 1
                         If modern_40_80.modern_40_o.Checked = True Then końcówka_modern_40.Show() Else końcówka_modern_80.Show()
                     ' In this table 2 x 250 = 500 sets 5 brackets. The same length in the other
                     ' two tables sets 3.
@@ -349,7 +348,7 @@ Public Class uchwyt_modern_potr_m_rura_rura
                         '1Obw. 2 x 225 cm
                         rura_ilość_text = "2 x 225cm"
                         ilość_uchwytów = 3
-                        ilość_łączników = 2
+                        ilość_łączników = 1
                         If modern_40_80.modern_40_o.Checked = True Then końcówka_modern_40.Show() Else końcówka_modern_80.Show()
                     Case "500"
                         '1Obw. 2 x 250 cm
@@ -511,7 +510,7 @@ Public Class uchwyt_modern_potr_m_rura_rura
                         '1Obw. 2 x 225 cm
                         rura_ilość_text = "2 x 225cm"
                         ilość_uchwytów = 3
-                        ilość_łączników = 2
+                        ilość_łączników = 1
                         If modern_40_80.modern_40_o.Checked = True Then końcówka_modern_40.Show() Else końcówka_modern_80.Show()
                     Case "500"
                         '1Obw. 2 x 250 cm
