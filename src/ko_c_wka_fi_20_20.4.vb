@@ -33,7 +33,6 @@ Partial Public Class końcówka_fi_20_20
             z10.BackColor = Color.Red
             z11.BackColor = Color.Red
             z12.BackColor = Color.Red
-            z13.BackColor = Color.Red
             z15.BackColor = Color.Red
             z17.BackColor = Color.Red
             z27.BackColor = Color.Red
@@ -52,7 +51,6 @@ Partial Public Class końcówka_fi_20_20
             z2_10.BackColor = Color.Red
             z2_11.BackColor = Color.Red
             z2_12.BackColor = Color.Red
-            z2_13.BackColor = Color.Red
             z2_15.BackColor = Color.Red
             z2_17.BackColor = Color.Red
             z2_27.BackColor = Color.Red

@@ -496,7 +496,6 @@ Partial Public Class końcówka_fi_30_20
             Me.z4.BackColor = System.Drawing.Color.Red
 
             Me.z14.BackColor = System.Drawing.Color.Red
-            Me.z17.BackColor = System.Drawing.Color.Red
 
             Me.z2_1.BackColor = System.Drawing.Color.Red
 
@@ -508,7 +507,6 @@ Partial Public Class końcówka_fi_30_20
             Me.z2_10.BackColor = System.Drawing.Color.Red
             Me.z2_11.BackColor = System.Drawing.Color.Red
             Me.z2_12.BackColor = System.Drawing.Color.Red
-            Me.z2_13.BackColor = System.Drawing.Color.Red
 
             Me.z2_15.BackColor = System.Drawing.Color.Red
             Me.z2_17.BackColor = System.Drawing.Color.Red
