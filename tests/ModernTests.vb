@@ -4,7 +4,8 @@ Public Class ModernTests
 
     ''' <summary>
     ''' MODERN 40, 350 cm, uchwyt pojedynczy ścienny L=80: jeden podział 2 x 175cm; po zamknięciu
-    ''' okna końcówki formularz pokazuje wybór z ceną pary jako ceną zestawu, a rabat liczy od niej.
+    ''' okna końcówki formularz pokazuje wybór z ceną pary jako ceną zestawu, a rabat liczy od niej;
+    ''' potem 450 cm: 2 x 225cm z jednym łącznikiem.
     ''' </summary>
     <Fact>
     Sub Modern_40_350_uchwyt_ścienny_do_ceny_i_rabatu()
@@ -41,6 +42,16 @@ Public Class ModernTests
                       Kliknij(okno.Button2)
                       Assert.Equal(150D, karnisz.cena_zestawu)
                       Assert.True(Okna.rabat_wyliczenie.Visible)
+
+                      ' 450 cm to dwie rury 2 x 225cm, więc jeden łącznik
+                      okno.ComboBox4.SelectedItem = "450"
+                      Kliknij(okno.Button1)
+                      Kliknij(Okna.uchwyt_modern_poj.PictureBox2)
+                      Okna.uchwyt_modern_poj.uchwyt_dł_ComboBox1.SelectedItem = "L=80"
+                      Kliknij(Okna.uchwyt_modern_poj.Button1)
+                      Kliknij(Okna.końcówka_modern_40.k2)
+                      Kliknij(Okna.końcówka_modern_40.Button2)
+                      Assert.Equal({"2 x 225cm", "3", "1"}, {okno.rura_ilość_txt.Text, okno.ilość_uchwytów_txt.Text, okno.ilość_łączników_txt.Text})
                   End Sub)
     End Sub
 
