@@ -32,7 +32,8 @@ Public Class Końcówka_fi_20_20Tests
 
     ''' <summary>
     ''' Kolejność odmów: k1 kolor przed uchwytem, k13 i k14 kolekcja przed uchwytem, k2_17 uchwyt
-    ''' przed kolekcją i kolorem, k2_27 kolor; k2_32 bez warunków.
+    ''' przed kolekcją i kolorem, k2_27 kolor; k2_32 bez warunków. W classic poler znaczniki zgadzają
+    ''' się z odmowami.
     ''' </summary>
     <Fact>
     Sub Odmowy_w_kolejności_handlerów()
@@ -54,6 +55,15 @@ Public Class Końcówka_fi_20_20Tests
                       Assert.Equal({"dostępne kolor inox ; antico ; satyna", kolekcja & "kolor poler antico ; satyna", kolekcja & "kolor antico ; satyna", "dostępne na rurę", "dostępne kolor inox ; antico ; satyna"}, teksty)
                       Assert.Equal("", karnisz.końcówka_1)
                       Assert.Equal("półkula SWAROVSKI", karnisz.końcówka_2)
+
+                      ' classic w kolorze poler: czerwone są tylko style, których kliknięcie odmawia
+                      okno.Close()
+                      karnisz.moduł = "classic_artdeco_proste"
+                      karnisz.uchwyt_rodzaj = 1
+                      okno = Okna.końcówka_fi_20_20
+                      okno.Show()
+                      Assert.Equal({Drawing.Color.Red, Drawing.Color.Lime, Drawing.Color.Lime}, {okno.z12.BackColor, okno.z13.BackColor, okno.z2_13.BackColor})
+                      Assert.Empty(Komunikaty(Sub() Kliknij(okno.k13)))
                   End Sub)
     End Sub
 
