@@ -1310,7 +1310,7 @@ Partial Class końcówka_fi_20_20
         '
         Me.z2_3.BackColor = System.Drawing.Color.Lime
         Me.z2_3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.z2_3.Location = New System.Drawing.Point(162, 563)
+        Me.z2_3.Location = New System.Drawing.Point(318, 116)
         Me.z2_3.Name = "z2_3"
         Me.z2_3.Size = New System.Drawing.Size(10, 10)
         Me.z2_3.TabIndex = 255
@@ -1400,7 +1400,7 @@ Partial Class końcówka_fi_20_20
         '
         Me.z2_14.BackColor = System.Drawing.Color.Lime
         Me.z2_14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.z2_14.Location = New System.Drawing.Point(318, 116)
+        Me.z2_14.Location = New System.Drawing.Point(162, 563)
         Me.z2_14.Name = "z2_14"
         Me.z2_14.Size = New System.Drawing.Size(10, 10)
         Me.z2_14.TabIndex = 245

@@ -59,15 +59,13 @@ Partial Public Class końcówka_fi_20_20
             z2_30.BackColor = Color.Red
         End If
 
-        ' On the second rod this rule also marks z2_3, which has no first-rod match here. The two
-        ' lists are not mirror images, so edit each rod's list on its own.
         If moduł = "techno_proste" Then
             z13.BackColor = Color.Red
             z14.BackColor = Color.Red
             z15.BackColor = Color.Red
             z16.BackColor = Color.Red
             z17.BackColor = Color.Red
-            z2_3.BackColor = Color.Red
+            z2_14.BackColor = Color.Red
             z2_13.BackColor = Color.Red
             z2_15.BackColor = Color.Red
             z2_16.BackColor = Color.Red
@@ -82,14 +80,14 @@ Partial Public Class końcówka_fi_20_20
             z14.BackColor = Color.Red
             z17.BackColor = Color.Red
             z2_1.BackColor = Color.Red
-            z2_3.BackColor = Color.Red
+            z2_14.BackColor = Color.Red
 
         End If
-        ' Bracket type 4 marks only z2_1 and z2_3 on the second rod. Type 5 marks those same two
+        ' Bracket type 4 marks only z2_1 and z2_14 on the second rod. Type 5 marks those same two
         ' and also z1, z14 and z17 on the first rod.
         If uchwyt_rodzaj = 4 Then
             z2_1.BackColor = Color.Red
-            z2_3.BackColor = Color.Red
+            z2_14.BackColor = Color.Red
 
         End If
 
