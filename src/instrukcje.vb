@@ -50,7 +50,7 @@ Public Class instrukcje
     ''' All five pictures sit at the same point (3,3) in the scrolling panel, so each case hides the
     ''' other four. For a value outside 1 to 5 none is hidden and they overlap.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub instrukcje_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Select Case karnisz.instrukcja
             Case 1
                 PictureBox1.Visible = True

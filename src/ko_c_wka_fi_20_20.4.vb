@@ -6,7 +6,7 @@ Partial Public Class końcówka_fi_20_20
     ''' the finish, model and bracket type rule out. Red is only a background colour here; this
     ''' method does nothing to stop a red cap being clicked.
     ''' </summary>
-    Private Sub końcówka_satyna_antico_fi_20_20_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub końcówka_fi_20_20_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' The window title shows the chosen finish.
         Text = kolor

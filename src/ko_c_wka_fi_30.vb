@@ -658,7 +658,7 @@ Public Class końcówka_fi_30
     ''' Load runs before any click. It clears the previous choice and paints the availability
     ''' markers for the current collection and colour.
     ''' </summary>
-    Private Sub końcówka_satyna_antico_fi_30_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub końcówka_fi_30_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The window title is replaced by the colour name, so the designer title "antico ø 30"
         ' never shows at run time.
         Me.Text = karnisz.kolor

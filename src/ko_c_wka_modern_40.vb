@@ -75,7 +75,7 @@ Public Class końcówka_modern_40
     ''' Resets the shared choice on every opening, so a style picked earlier cannot pass the empty
     ''' check in Button2_Click.
     ''' </summary>
-    Private Sub końcówka_modern_80_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub końcówka_modern_40_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         rodzaj_końcówki_1_txt.Text = ""
         karnisz.końcówka_1 = ""
         karnisz.końcówka_1_cena = 0

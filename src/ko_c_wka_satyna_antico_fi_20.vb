@@ -116,7 +116,7 @@ Partial Public Class końcówka_fi_20
     ''' Sets the caption and group title, clears any earlier choice, and marks in red the options
     ''' ruled out by colour, rod type and bracket.
     ''' </summary>
-    Private Sub końcówka_satyna_antico_fi_20_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub końcówka_fi_20_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The caption shows the chosen colour, which is also the value the poler checks compare
         ' against.
         Me.Text = kolor

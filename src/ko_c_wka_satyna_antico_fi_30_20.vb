@@ -471,7 +471,7 @@ Partial Public Class końcówka_fi_30_20
     ''' The click handlers apply their own refusals separately, so a rule changed here is not picked
     ''' up by them.
     ''' </summary>
-    Private Sub końcówka_satyna_antico_fi_30_20_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub końcówka_fi_30_20_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.Text = karnisz.kolor
 

@@ -171,7 +171,7 @@ Public Class końcówka_techno_fi_12_12
     ''' Names are emptied on every load, so confirm needs a fresh choice on both rods. Prices are
     ''' not reset, but they are only shown or copied once a name is set.
     ''' </summary>
-    Private Sub końcówka_techno_antico_fi_12_12_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub końcówka_techno_fi_12_12_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Replaces the designer caption with the value in karnisz.kolor.
         Me.Text = karnisz.kolor

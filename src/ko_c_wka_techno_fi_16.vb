@@ -106,7 +106,7 @@ Public Class końcówka_techno_fi_16
     ''' earlier dialog left a choice. The old price is kept, but it is never shown while the name is
     ''' empty.
     ''' </summary>
-    Private Sub końcówka_techno_inox_fi_16_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub końcówka_techno_fi_16_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = karnisz.kolor
         Me.rodzaj_końcówki_1_txt.Text = ""
         karnisz.końcówka_1 = ""

@@ -9,7 +9,7 @@ Public Class uchwyt_modern_pod_m_rura
     ''' Starts with no bracket type highlighted and no length. The literal "L= ?" is the no-length
     ''' marker that the other handlers compare against, so it must match exactly everywhere.
     ''' </summary>
-    Private Sub uchwyty_poj_rura_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub uchwyt_modern_pod_m_rura_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         PictureBox1.BorderStyle = BorderStyle.None
         PictureBox2.BorderStyle = BorderStyle.None

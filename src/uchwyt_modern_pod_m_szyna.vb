@@ -6,7 +6,7 @@ Public Class uchwyt_modern_pod_m_szyna
     ''' at "L= ?", so Button1 refuses to store anything until a bracket type and a length are
     ''' chosen.
     ''' </summary>
-    Private Sub uchwyty_poj_rura_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub uchwyt_modern_pod_m_szyna_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         PictureBox1.BorderStyle = BorderStyle.None
         PictureBox2.BorderStyle = BorderStyle.None
         uchwyt_dł_ComboBox1.Items.Clear()

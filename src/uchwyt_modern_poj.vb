@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class uchwyt_modern_poj
 
-    Private Sub uchwyty_poj_rura_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub uchwyt_modern_poj_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.PictureBox1.BorderStyle = BorderStyle.None
         Me.PictureBox2.BorderStyle = BorderStyle.None
         ' No length list exists until a bracket picture is clicked, so the combo starts empty with

@@ -10,7 +10,7 @@ Public Class uchwyt_modern_potr_m_rura_rura
     ''' Resets the screen on every load: neither picture is marked, and the length list stays empty
     ''' until a bracket picture is clicked.
     ''' </summary>
-    Private Sub uchwyty_poj_rura_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub uchwyt_modern_potr_m_rura_rura_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         PictureBox1.BorderStyle = BorderStyle.None
         PictureBox2.BorderStyle = BorderStyle.None
 

@@ -10,7 +10,7 @@ Public Class uchwyt_modern_potr_m_rura_szyna
     ''' Resets the pictures, the length list and the label to the unchosen state each time the form
     ''' loads, and sets the title from the calling module.
     ''' </summary>
-    Private Sub uchwyty_poj_rura_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub uchwyt_modern_potr_m_rura_szyna_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Neither picture starts out marked. A raised border later marks the chosen bracket type.
         PictureBox1.BorderStyle = BorderStyle.None

@@ -5,7 +5,7 @@
 ''' </summary>
 Public Class uchwyt_modern_potr_m_szyna_szyna
 
-    Private Sub uchwyty_poj_rura_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub uchwyt_modern_potr_m_szyna_szyna_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         PictureBox1.BorderStyle = BorderStyle.None
         PictureBox2.BorderStyle = BorderStyle.None
 

@@ -3,7 +3,7 @@ Public Class uchwyt_pod_szyna_szyna
     ''' Starts with no bracket framed and the length at the "L= ?" placeholder. The title shows the
     ''' calling module's three selections, and an unknown moduł keeps the designer title.
     ''' </summary>
-    Private Sub uchwyty_poj_rura_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub uchwyt_pod_szyna_szyna_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         PictureBox1.BorderStyle = BorderStyle.None
         PictureBox2.BorderStyle = BorderStyle.None
         PictureBox3.BorderStyle = BorderStyle.None

@@ -9,7 +9,7 @@ Public Class uchwyt_poj_rura
     ''' Every picture starts unhighlighted and the length label starts at "L= ?". Button1 treats
     ''' that value as "no length chosen yet".
     ''' </summary>
-    Private Sub uchwyty_poj_rura_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub uchwyt_poj_rura_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         PictureBox1.BorderStyle = BorderStyle.None
         PictureBox2.BorderStyle = BorderStyle.None

@@ -3,7 +3,7 @@
 ''' kolekcja, then opens the end-cap form matching średnica.
 ''' </summary>
 Public Class uchwyt_poj_szyna
-    Private Sub uchwyty_poj_rura_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub uchwyt_poj_szyna_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         PictureBox1.BorderStyle = Windows.Forms.BorderStyle.None
         PictureBox2.BorderStyle = Windows.Forms.BorderStyle.None
         ' "L= ?" in uchwyt_dł_txt is the marker Button1_Click treats as "no length chosen", so it

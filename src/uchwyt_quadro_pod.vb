@@ -3,7 +3,7 @@
 ''' karnisz.uchwyt_dł, and the form then hands over to końcówka_quadro_20_20.
 ''' </summary>
 Public Class uchwyt_quadro_pod
-    Private Sub uchwyty_poj_rura_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub uchwyt_quadro_pod_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         PictureBox1.BorderStyle = BorderStyle.None
         PictureBox2.BorderStyle = BorderStyle.None

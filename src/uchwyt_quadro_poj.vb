@@ -1,6 +1,6 @@
 Public Class uchwyt_quadro_poj
 
-    Private Sub uchwyty_poj_rura_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub uchwyt_quadro_poj_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         PictureBox1.BorderStyle = 0
         PictureBox2.BorderStyle = 0
