@@ -10,9 +10,9 @@ Partial Public Class końcówka_fi_20
         ' This check runs before any border is cleared. A refused click therefore leaves the
         ' previous highlight and the stored name and price unchanged.
         If karnisz.kolor = "poler" Then
-            ' Style 64 shows the notice with the information icon. The user can only close it, so
+            ' Information shows the notice with its icon. The user can only close it, so
             ' nothing is stored.
-            MsgBox("dostępne kolor inox ; antico ; satyna", 64, )
+            MsgBox("dostępne kolor inox ; antico ; satyna", MsgBoxStyle.Information)
             Exit Sub
         End If
 
@@ -70,7 +70,7 @@ Partial Public Class końcówka_fi_20
     Private Sub k31_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles k31.Click
 
         If karnisz.kolor = "poler" Then
-            MsgBox("dostępne kolor inox ; antico ; satyna", 64, )
+            MsgBox("dostępne kolor inox ; antico ; satyna", MsgBoxStyle.Information)
             Exit Sub
         End If
 
@@ -126,7 +126,7 @@ Partial Public Class końcówka_fi_20
 
         If karnisz.moduł = "techno_proste" Then
             ' Chr(10) splits the notice into a collection line and a colour line.
-            MsgBox("dostępne w kolekcji CLASSIC ; ART-DECO" & Chr(10) & "kolor: antico ; satyna ; poler", 64, )
+            MsgBox("dostępne w kolekcji CLASSIC ; ART-DECO" & Chr(10) & "kolor: antico ; satyna ; poler", MsgBoxStyle.Information)
             Exit Sub
         End If
 
@@ -179,10 +179,10 @@ Partial Public Class końcówka_fi_20
         ' The collection check runs first. With both "techno_proste" and "poler" set, only this
         ' notice appears, and the colour notice below is never shown.
         If karnisz.moduł = "techno_proste" Then
-            MsgBox("dostępne w kolekcji CLASSIC ; ART-DECO" & Chr(10) & "kolor antico ; satyna", 64, )
+            MsgBox("dostępne w kolekcji CLASSIC ; ART-DECO" & Chr(10) & "kolor antico ; satyna", MsgBoxStyle.Information)
             Exit Sub
         ElseIf karnisz.kolor = "poler" Then
-            MsgBox("dostępne kolor antico ; satyna", 64, )
+            MsgBox("dostępne kolor antico ; satyna", MsgBoxStyle.Information)
             Exit Sub
         End If
 

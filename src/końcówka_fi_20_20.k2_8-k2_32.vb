@@ -12,9 +12,9 @@ Partial Public Class końcówka_fi_20_20
         ' karnisz.końcówka_2_cena all keep their old values.
         If karnisz.kolor = "poler" Then
 
-            ' Style 64 shows an information icon. The box is modal, so the handler ends only after
+            ' Information shows an information icon. The box is modal, so the handler ends only after
             ' the user closes it.
-            MsgBox("dostępne kolor inox ; antico ; satyna", 64)
+            MsgBox("dostępne kolor inox ; antico ; satyna", MsgBoxStyle.Information)
 
         Else
 
@@ -75,7 +75,7 @@ Partial Public Class końcówka_fi_20_20
         ' Same rule as k2_8: refused only when the colour is "poler", price 40.
         If karnisz.kolor = "poler" Then
 
-            MsgBox("dostępne kolor inox ; antico ; satyna", 64)
+            MsgBox("dostępne kolor inox ; antico ; satyna", MsgBoxStyle.Information)
 
         Else
 
@@ -129,7 +129,7 @@ Partial Public Class końcówka_fi_20_20
         ' Same rule as k2_8: refused only when the colour is "poler", price 40.
         If karnisz.kolor = "poler" Then
 
-            MsgBox("dostępne kolor inox ; antico ; satyna", 64)
+            MsgBox("dostępne kolor inox ; antico ; satyna", MsgBoxStyle.Information)
 
         Else
 
@@ -183,7 +183,7 @@ Partial Public Class końcówka_fi_20_20
         ' Same rule as k2_8: refused only when the colour is "poler", price 40.
         If karnisz.kolor = "poler" Then
 
-            MsgBox("dostępne kolor inox ; antico ; satyna", 64)
+            MsgBox("dostępne kolor inox ; antico ; satyna", MsgBoxStyle.Information)
 
         Else
 
@@ -236,7 +236,7 @@ Partial Public Class końcówka_fi_20_20
         ' Same rule as k2_8: refused only when the colour is "poler", price 40.
         If karnisz.kolor = "poler" Then
 
-            MsgBox("dostępne kolor inox ; antico ; satyna", 64)
+            MsgBox("dostępne kolor inox ; antico ; satyna", MsgBoxStyle.Information)
 
         Else
 
@@ -297,7 +297,7 @@ Partial Public Class końcówka_fi_20_20
 
             ' The message is only informational. Closing it leaves the current selection as it
             ' was.
-            MsgBox("dostępne w kolekcji CLASSIC ; ART-DECO" & ControlChars.Lf & "kolor poler antico ; satyna", 64)
+            MsgBox("dostępne w kolekcji CLASSIC ; ART-DECO" & ControlChars.Lf & "kolor poler antico ; satyna", MsgBoxStyle.Information)
 
 
         Else
@@ -354,11 +354,11 @@ Partial Public Class końcówka_fi_20_20
 
         If karnisz.moduł = "techno_proste" Then
 
-            MsgBox("dostępne w kolekcji CLASSIC ; ART-DECO" & ControlChars.Lf & "kolor antico ; satyna", 64)
+            MsgBox("dostępne w kolekcji CLASSIC ; ART-DECO" & ControlChars.Lf & "kolor antico ; satyna", MsgBoxStyle.Information)
 
         ElseIf karnisz.uchwyt_rodzaj = 5 Or karnisz.uchwyt_rodzaj = 4 Then
 
-            MsgBox("dostępne na rurę", 64)
+            MsgBox("dostępne na rurę", MsgBoxStyle.Information)
 
         Else
 
@@ -416,11 +416,11 @@ Partial Public Class końcówka_fi_20_20
 
         If karnisz.moduł = "techno_proste" Then
 
-            MsgBox("dostępne w kolekcji CLASSIC ; ART-DECO" & ControlChars.Lf & "kolor antico ; satyna", 64)
+            MsgBox("dostępne w kolekcji CLASSIC ; ART-DECO" & ControlChars.Lf & "kolor antico ; satyna", MsgBoxStyle.Information)
 
         ElseIf karnisz.kolor = "poler" Then
 
-            MsgBox("dostępne kolor antico ; satyna", 64)
+            MsgBox("dostępne kolor antico ; satyna", MsgBoxStyle.Information)
 
         Else
 
@@ -474,11 +474,11 @@ Partial Public Class końcówka_fi_20_20
 
         If karnisz.moduł = "techno_proste" Then
 
-            MsgBox("dostępne w kolekcji CLASSIC ; ART-DECO" & ControlChars.Lf & "kolor antico ; satyna", 64)
+            MsgBox("dostępne w kolekcji CLASSIC ; ART-DECO" & ControlChars.Lf & "kolor antico ; satyna", MsgBoxStyle.Information)
 
         ElseIf karnisz.uchwyt_rodzaj = 5 Or karnisz.uchwyt_rodzaj = 4 Then
 
-            MsgBox("dostępne na rurę", 64)
+            MsgBox("dostępne na rurę", MsgBoxStyle.Information)
 
         Else
 

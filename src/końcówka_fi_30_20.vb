@@ -442,7 +442,7 @@ Partial Public Class końcówka_fi_30_20
 
             ' This is the same doubling as for the first run: a stored 50 is shown as 100 zł for
             ' the set of two.
-            Me.rodzaj_końcówki_2_txt.Text = karnisz.końcówka_2 & "  " & CStr(karnisz.końcówka_2_cena * 2) & "  zł/kpl. 2szt."
+            Me.rodzaj_końcówki_2_txt.Text = karnisz.końcówka_2 & "  " & karnisz.końcówka_2_cena * 2 & "  zł/kpl. 2szt."
 
         End If
 
@@ -460,7 +460,7 @@ Partial Public Class końcówka_fi_30_20
 
             ' The price is stored per piece and shown for a pair, so it is doubled here. For
             ' example, a stored 290 is shown as 580 and a stored 390 as 780.
-            Me.rodzaj_końcówki_1_txt.Text = karnisz.końcówka_1 & "  " & CStr(karnisz.końcówka_1_cena * 2) & "  zł/kpl. 2szt."
+            Me.rodzaj_końcówki_1_txt.Text = karnisz.końcówka_1 & "  " & karnisz.końcówka_1_cena * 2 & "  zł/kpl. 2szt."
 
         End If
 

@@ -97,7 +97,7 @@ Public Class uchwyt_modern_pod_m_szyna
     ''' </summary>
     Private Sub uchwyt_dł_ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uchwyt_dł_ComboBox1.SelectedIndexChanged
         If uchwyt_dł_ComboBox1.Text = "L= ?" Then
-            MsgBox("Proszę wybrać rodzaj uchwytu", 64 + 0)
+            MsgBox("Proszę wybrać rodzaj uchwytu", MsgBoxStyle.Information + MsgBoxStyle.OkOnly)
         Else
             uchwyt_dł_txt.Text = uchwyt_dł_ComboBox1.Text
 
@@ -108,15 +108,15 @@ Public Class uchwyt_modern_pod_m_szyna
     ''' <summary>
     ''' Runs when the user confirms. Both checks rely on sentinel values. uchwyt_opis_txt stays
     ''' empty until one of the four pictures is clicked. uchwyt_dł_txt holds "L= ?" until a length
-    ''' is picked after the last picture click. 64 + 0 shows an information icon with an OK button
+    ''' is picked after the last picture click. Information + OkOnly shows an icon with an OK button
     ''' only.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If uchwyt_opis_txt.Text = "" Then
-            MsgBox("proszę wybrać typ uchwytu", 64 + 0)
+            MsgBox("proszę wybrać typ uchwytu", MsgBoxStyle.Information + MsgBoxStyle.OkOnly)
             Exit Sub
         ElseIf uchwyt_dł_txt.Text = "L= ?" Then
-            MsgBox("proszę wybrać długość uchwytu L=", 64 + 0)
+            MsgBox("proszę wybrać długość uchwytu L=", MsgBoxStyle.Information + MsgBoxStyle.OkOnly)
             Exit Sub
 
         Else
