@@ -75,18 +75,15 @@ Public Class końcówka_techno_fi_12
 
     End Sub
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim wybrany_moduł As String
-
         ' An empty name means no style has been clicked since Load.
         If karnisz.końcówka_1 = "" Then
             MsgBox("Proszę wybrać rodzaj końcówki", vbInformation)
             Exit Sub
         End If
 
-        wybrany_moduł = karnisz.moduł
         ' Only these two module names fill a quote form and close the dialog. Any other value
         ' leaves the dialog open and fills nothing.
-        Select Case wybrany_moduł
+        Select Case karnisz.moduł
             Case "techno_gięte"
                 techno_gięte.końcówka_1_txt.Text = karnisz.końcówka_1
                 techno_gięte.końcówka_1_ilość_txt.Text = "2"

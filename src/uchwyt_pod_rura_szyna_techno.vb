@@ -155,11 +155,9 @@ Public Class uchwyt_pod_rura_szyna_techno
         uchwyt_dł_ComboBox1.Items.Clear()
         uchwyt_dł_ComboBox1.Text = "L= ?"
         uchwyt_dł_txt.Text = "L= ?"
-        Dim tytuł As String
 
         ' This title is used only when moduł matches none of the cases below.
-        tytuł = techno_proste.ComboBox2.Text & "  " & techno_proste.ComboBox3.Text
-        Me.Text = tytuł
+        Me.Text = techno_proste.ComboBox2.Text & "  " & techno_proste.ComboBox3.Text
 
 
         ' Any finish not listed here keeps the designer default, green.
