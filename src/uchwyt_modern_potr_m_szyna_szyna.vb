@@ -185,7 +185,7 @@ Public Class uchwyt_modern_potr_m_szyna_szyna
                     Case "450"
                         rura_ilość_text = "2 x 225cm"
                         ilość_uchwytów = "3"
-                        ilość_łączników = "2"
+                        ilość_łączników = "1"
 
                         If modern_40_80.modern_40_o.Checked = True Then
                             końcówka_modern_40.Show()
@@ -355,7 +355,7 @@ Public Class uchwyt_modern_potr_m_szyna_szyna
                     Case "450"
                         rura_ilość_text = "2 x 225cm"
                         ilość_uchwytów = "3"
-                        ilość_łączników = "2"
+                        ilość_łączników = "1"
 
                         If modern_40_80.modern_40_o.Checked = True Then
                             końcówka_modern_40.Show()
@@ -520,7 +520,7 @@ Public Class uchwyt_modern_potr_m_szyna_szyna
                     Case "450"
                         rura_ilość_text = "2 x 225cm"
                         ilość_uchwytów = "3"
-                        ilość_łączników = "2"
+                        ilość_łączników = "1"
 
                         If modern_40_80.modern_40_o.Checked = True Then
                             końcówka_modern_40.Show()

@@ -5,7 +5,7 @@ Public Class ModernTests
     ''' <summary>
     ''' MODERN 40, 350 cm, uchwyt pojedynczy ścienny L=80: jeden podział 2 x 175cm; po zamknięciu
     ''' okna końcówki formularz pokazuje wybór z ceną pary jako ceną zestawu, a rabat liczy od niej;
-    ''' potem 450 cm: 2 x 225cm z jednym łącznikiem.
+    ''' potem 450 cm: 2 x 225cm z jednym łącznikiem, także przy uchwycie potrójnym szyna / szyna.
     ''' </summary>
     <Fact>
     Sub Modern_40_350_uchwyt_ścienny_do_ceny_i_rabatu()
@@ -52,6 +52,12 @@ Public Class ModernTests
                       Kliknij(Okna.końcówka_modern_40.k2)
                       Kliknij(Okna.końcówka_modern_40.Button2)
                       Assert.Equal({"2 x 225cm", "3", "1"}, {okno.rura_ilość_txt.Text, okno.ilość_uchwytów_txt.Text, okno.ilość_łączników_txt.Text})
+                      okno.ComboBox1.SelectedItem = "potrójny modern / szyna / szyna"
+                      Kliknij(okno.Button1)
+                      Kliknij(Okna.uchwyt_modern_potr_m_szyna_szyna.PictureBox2)
+                      Okna.uchwyt_modern_potr_m_szyna_szyna.uchwyt_dł_ComboBox1.SelectedItem = "L=80"
+                      Kliknij(Okna.uchwyt_modern_potr_m_szyna_szyna.Button1)
+                      Assert.Equal({"2 x 225cm", "1"}, {karnisz.rura_ilość_text, karnisz.ilość_łączników})
                   End Sub)
     End Sub
 
